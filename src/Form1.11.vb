@@ -1,0 +1,588 @@
+Imports System.Media
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Dim Incorrect As Wrong
+    Private c As Integer
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    ''' <summary>
+    ''' Returns a whole number from 0 to 2572. Rnd gives a value in [0, 1) and Int truncates, so the
+    ''' upper bound is one less than the multiplier. Randomize reseeds from the system timer on
+    ''' every call.
+    ''' </summary>
+    Private Function RandomAirportsMeaning() As Integer
+        Randomize()
+        Dim Transition As Integer = CInt(Int(2573 * Rnd()))
+        Return Transition
+    End Function
+    ''' <summary>
+    ''' Returns 0 to 290, by the same Rnd and Int rule as above.
+    ''' </summary>
+    Private Function RandomCapitalsMeaning() As Integer
+        Randomize()
+        Dim Transition As Integer = CInt(Int(291 * Rnd()))
+        Return Transition
+    End Function
+    ''' <summary>
+    ''' Returns 0 to 215.
+    ''' </summary>
+    Private Function RandomSATMeaning() As Integer
+        Randomize()
+        Dim Transition As Integer = CInt(Int(216 * Rnd()))
+        Return Transition
+    End Function
+    ''' <summary>
+    ''' Returns 0 to 390.
+    ''' </summary>
+    Private Function RandomTOEFLMeaning() As Integer
+        Randomize()
+        Dim Transition As Integer = CInt(Int(391 * Rnd()))
+        Return Transition
+    End Function
+    ''' <summary>
+    ''' Returns 0 to 1303.
+    ''' </summary>
+    Private Function RandomGMATMeaning() As Integer
+        Randomize()
+        Dim Transition As Integer = CInt(Int(1304 * Rnd()))
+        Return Transition
+    End Function
+    ''' <summary>
+    ''' Returns 0 to 1096.
+    ''' </summary>
+    Private Function RandomASVABMeaning() As Integer
+        Randomize()
+        Dim Transition As Integer = CInt(Int(1097 * Rnd()))
+        Return Transition
+    End Function
+    ''' <summary>
+    ''' Returns 0 to 1937.
+    ''' </summary>
+    Private Function RandomSpanishMeaning() As Integer
+        Randomize()
+        Dim Transition As Integer = CInt(Int(1938 * Rnd()))
+        Return Transition
+    End Function
+    ''' <summary>
+    ''' Returns 0 to 2106.
+    ''' </summary>
+    Private Function RandomGREMeaning() As Integer
+        Randomize()
+        Dim Transition As Integer = CInt(Int(2107 * Rnd()))
+        Return Transition
+    End Function
+    ''' <summary>
+    ''' Returns 0 to 4, the same range as the five Answer indices compared in the button handlers.
+    ''' </summary>
+    Private Function RandomWord() As Integer
+        Randomize()
+        Dim Transition As Integer = CInt(Int(5 * Rnd()))
+        Return Transition
+    End Function
+    ''' <summary>
+    ''' Score as a rounded percentage of c over a. It is only reached after a has been incremented,
+    ''' so a is at least 1. With a = 0 the division gives NaN and CInt throws OverflowException.
+    ''' Example: c = 2 and a = 3 gives 0.667, shown as 67. CInt rounds halves to even, so c = 1 and
+    ''' a = 8 (12.5) shows as 12.
+    ''' </summary>
+    Private Function p() As Integer
+        Dim Precentage As Double = c / a
+        Return CInt(Precentage * 100)
+    End Function
+    ''' <summary>
+    ''' Also handles a double-click on NotifyIcon1, which shows a GRE question and leaves a and c as
+    ''' they are.
+    ''' </summary>
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load, NotifyIcon1.DoubleClick
+        Me.RePromptGRE()
+    End Sub
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim Answer(4) As Integer
+        Answer(0) = 0
+        Answer(1) = 1
+        Answer(2) = 2
+        Answer(3) = 3
+        Answer(4) = 4
+        ' Answer holds each slot's own index, so this button is right exactly when
+        ' Simulcast.Result is 0. Buttons 2 to 5 compare 1 to 4 the same way.
+        If Answer(0) = Simulcast.Result Then
+            ToolStripStatusLabel2.Text = "Correct!...  Try another one!"
+            ' The counters and the next question change only inside this Ok check, after the user
+            ' closes the box pairing the word in Label6 with the chosen meaning.
+            If MsgBox(CStr(Label6.Text & " ≈ " & Label1.Text), MsgBoxStyle.OkOnly, "Correct!") = MsgBoxResult.Ok Then
+                ' Both counters rise together on a correct pick, so c never exceeds a and the
+                ' percentage stays between 0 and 100.
+                a = a + 1
+                c = c + 1
+                ToolStripStatusLabel1.Text = p() & "% = " & CStr(c) & " of " & CStr(a)
+                ' Language values 1 to 11 each select one list, and any other value leaves the
+                ' current question on screen. This chain repeats in every button handler and in
+                ' the Skip and New menus, so a new list has to be added to all of them.
+                If Simulcast.Language = 1 Then
+                    Me.RePromptGRE()
+                End If
+                If Simulcast.Language = 2 Then
+                    Me.RePromptSpanish()
+                End If
+                If Simulcast.Language = 3 Then
+                    Me.RePromptASVAB()
+                End If
+                If Simulcast.Language = 4 Then
+                    Me.RePromptGMAT()
+                End If
+                If Simulcast.Language = 5 Then
+                    Me.RePromptTOEFL()
+                End If
+                If Simulcast.Language = 6 Then
+                    Me.RePromptSAT()
+                End If
+                If Simulcast.Language = 7 Then
+                    Me.RePromptCapitals()
+                End If
+                If Simulcast.Language = 8 Then
+                    Me.RePromptFilms()
+                End If
+                If Simulcast.Language = 9 Then
+                    Me.RePromptAirports()
+                End If
+                If Simulcast.Language = 10 Then
+                    Me.RePromptElements()
+                End If
+                If Simulcast.Language = 11 Then
+                    Me.RePromptInternet()
+                End If
+            End If
+        Else
+            ' A wrong pick counts as an attempt but draws no new question, so the user keeps the
+            ' same word and can try again. Every wrong try lowers the percentage.
+            ToolStripStatusLabel2.Text = "Incorrect...  Please select another choice."
+            a = a + 1
+            ToolStripStatusLabel1.Text = p() & "% = " & CStr(c) & " of " & CStr(a)
+            MsgBox("   Incorrect", MsgBoxStyle.OkOnly, "")
+        End If
+        ' Focus returns whether the button took focus, and only then is focus moved to Label6.
+        If Button1.Focus Then
+            Label6.Focus()
+        End If
+    End Sub
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim Answer(4) As Integer
+        Answer(0) = 0
+        Answer(1) = 1
+        Answer(2) = 2
+        Answer(3) = 3
+        Answer(4) = 4
+        If Answer(1) = Simulcast.Result Then
+            ToolStripStatusLabel2.Text = "Correct!...  Try another one!"
+            If MsgBox(CStr(Label6.Text & " ≈ " & Label2.Text), MsgBoxStyle.OkOnly, "Correct!") = MsgBoxResult.Ok Then
+                a = a + 1
+                c = c + 1
+                ToolStripStatusLabel1.Text = p() & "% = " & CStr(c) & " of " & CStr(a)
+                If Simulcast.Language = 1 Then
+                    Me.RePromptGRE()
+                End If
+                If Simulcast.Language = 2 Then
+                    Me.RePromptSpanish()
+                End If
+                If Simulcast.Language = 3 Then
+                    Me.RePromptASVAB()
+                End If
+                If Simulcast.Language = 4 Then
+                    Me.RePromptGMAT()
+                End If
+                If Simulcast.Language = 5 Then
+                    Me.RePromptTOEFL()
+                End If
+                If Simulcast.Language = 6 Then
+                    Me.RePromptSAT()
+                End If
+                If Simulcast.Language = 7 Then
+                    Me.RePromptCapitals()
+                End If
+                If Simulcast.Language = 8 Then
+                    Me.RePromptFilms()
+                End If
+                If Simulcast.Language = 9 Then
+                    Me.RePromptAirports()
+                End If
+                If Simulcast.Language = 10 Then
+                    Me.RePromptElements()
+                End If
+                If Simulcast.Language = 11 Then
+                    Me.RePromptInternet()
+                End If
+            End If
+        Else
+            ToolStripStatusLabel2.Text = "Incorrect...  Please select another choice."
+            a = a + 1
+            ToolStripStatusLabel1.Text = p() & "% = " & CStr(c) & " of " & CStr(a)
+            MsgBox("   Incorrect", MsgBoxStyle.OkOnly, "")
+        End If
+        If Button2.Focus Then
+            Label6.Focus()
+        End If
+    End Sub
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Dim Answer(4) As Integer
+        Answer(0) = 0
+        Answer(1) = 1
+        Answer(2) = 2
+        Answer(3) = 3
+        Answer(4) = 4
+        If Answer(2) = Simulcast.Result Then
+            ToolStripStatusLabel2.Text = "Correct!...  Try another one!"
+            If MsgBox(CStr(Label6.Text & " ≈ " & Label3.Text), MsgBoxStyle.OkOnly, "Correct!") = MsgBoxResult.Ok Then
+                a = a + 1
+                c = c + 1
+                ToolStripStatusLabel1.Text = p() & "% = " & CStr(c) & " of " & CStr(a)
+                If Simulcast.Language = 1 Then
+                    Me.RePromptGRE()
+                End If
+                If Simulcast.Language = 2 Then
+                    Me.RePromptSpanish()
+                End If
+                If Simulcast.Language = 3 Then
+                    Me.RePromptASVAB()
+                End If
+                If Simulcast.Language = 4 Then
+                    Me.RePromptGMAT()
+                End If
+                If Simulcast.Language = 5 Then
+                    Me.RePromptTOEFL()
+                End If
+                If Simulcast.Language = 6 Then
+                    Me.RePromptSAT()
+                End If
+                If Simulcast.Language = 7 Then
+                    Me.RePromptCapitals()
+                End If
+                If Simulcast.Language = 8 Then
+                    Me.RePromptFilms()
+                End If
+                If Simulcast.Language = 9 Then
+                    Me.RePromptAirports()
+                End If
+                If Simulcast.Language = 10 Then
+                    Me.RePromptElements()
+                End If
+                If Simulcast.Language = 11 Then
+                    Me.RePromptInternet()
+                End If
+            End If
+        Else
+            ToolStripStatusLabel2.Text = "Incorrect...  Please select another choice."
+            a = a + 1
+            ToolStripStatusLabel1.Text = p() & "% = " & CStr(c) & " of " & CStr(a)
+            MsgBox("   Incorrect", MsgBoxStyle.OkOnly, "")
+        End If
+        If Button3.Focus Then
+            Label6.Focus()
+        End If
+    End Sub
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Dim Answer(4) As Integer
+        Answer(0) = 0
+        Answer(1) = 1
+        Answer(2) = 2
+        Answer(3) = 3
+        Answer(4) = 4
+        If Answer(3) = Simulcast.Result Then
+            ToolStripStatusLabel2.Text = "Correct!...  Try another one!"
+            If MsgBox(CStr(Label6.Text & " ≈ " & Label4.Text), MsgBoxStyle.OkOnly, "Correct!") = MsgBoxResult.Ok Then
+                a = a + 1
+                c = c + 1
+                ToolStripStatusLabel1.Text = p() & "% = " & CStr(c) & " of " & CStr(a)
+                If Simulcast.Language = 1 Then
+                    Me.RePromptGRE()
+                End If
+                If Simulcast.Language = 2 Then
+                    Me.RePromptSpanish()
+                End If
+                If Simulcast.Language = 3 Then
+                    Me.RePromptASVAB()
+                End If
+                If Simulcast.Language = 4 Then
+                    Me.RePromptGMAT()
+                End If
+                If Simulcast.Language = 5 Then
+                    Me.RePromptTOEFL()
+                End If
+                If Simulcast.Language = 6 Then
+                    Me.RePromptSAT()
+                End If
+                If Simulcast.Language = 7 Then
+                    Me.RePromptCapitals()
+                End If
+                If Simulcast.Language = 8 Then
+                    Me.RePromptFilms()
+                End If
+                If Simulcast.Language = 9 Then
+                    Me.RePromptAirports()
+                End If
+                If Simulcast.Language = 10 Then
+                    Me.RePromptElements()
+                End If
+                If Simulcast.Language = 11 Then
+                    Me.RePromptInternet()
+                End If
+            End If
+        Else
+            ToolStripStatusLabel2.Text = "Wrong...  Please select another choice."
+            a = a + 1
+            ToolStripStatusLabel1.Text = p() & "% = " & CStr(c) & " of " & CStr(a)
+            MsgBox("   Incorrect", MsgBoxStyle.OkOnly, "")
+        End If
+        If Button4.Focus Then
+            Label6.Focus()
+        End If
+    End Sub
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Dim Answer(4) As Integer
+        Answer(0) = 0
+        Answer(1) = 1
+        Answer(2) = 2
+        Answer(3) = 3
+        Answer(4) = 4
+        If Answer(4) = Simulcast.Result Then
+            ToolStripStatusLabel2.Text = "Correct!...  Try another one!"
+            If MsgBox(CStr(Label6.Text & " ≈ " & Label5.Text), MsgBoxStyle.OkOnly, "Correct!") = MsgBoxResult.Ok Then
+                a = a + 1
+                c = c + 1
+                ToolStripStatusLabel1.Text = p() & "% = " & CStr(c) & " of " & CStr(a)
+                If Simulcast.Language = 1 Then
+                    Me.RePromptGRE()
+                End If
+                If Simulcast.Language = 2 Then
+                    Me.RePromptSpanish()
+                End If
+                If Simulcast.Language = 3 Then
+                    Me.RePromptASVAB()
+                End If
+                If Simulcast.Language = 4 Then
+                    Me.RePromptGMAT()
+                End If
+                If Simulcast.Language = 5 Then
+                    Me.RePromptTOEFL()
+                End If
+                If Simulcast.Language = 6 Then
+                    Me.RePromptSAT()
+                End If
+                If Simulcast.Language = 7 Then
+                    Me.RePromptCapitals()
+                End If
+                If Simulcast.Language = 8 Then
+                    Me.RePromptFilms()
+                End If
+                If Simulcast.Language = 9 Then
+                    Me.RePromptAirports()
+                End If
+                If Simulcast.Language = 10 Then
+                    Me.RePromptElements()
+                End If
+                If Simulcast.Language = 11 Then
+                    Me.RePromptInternet()
+                End If
+            End If
+        Else
+            ToolStripStatusLabel2.Text = "Wrong...  Please select another choice."
+            a = a + 1
+            ToolStripStatusLabel1.Text = p() & "% = " & CStr(c) & " of " & CStr(a)
+            MsgBox("   Incorrect", MsgBoxStyle.OkOnly, "")
+        End If
+        If Button5.Focus Then
+            Label6.Focus()
+        End If
+    End Sub
+    ''' <summary>
+    ''' Draws a new question from the current list without changing a or c, so a skipped word is not
+    ''' scored.
+    ''' </summary>
+    Private Sub SkipToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SkipToolStripMenuItem.Click
+        If Simulcast.Language = 1 Then
+            Me.RePromptGRE()
+        End If
+        If Simulcast.Language = 2 Then
+            Me.RePromptSpanish()
+        End If
+        If Simulcast.Language = 3 Then
+            Me.RePromptASVAB()
+        End If
+        If Simulcast.Language = 4 Then
+            Me.RePromptGMAT()
+        End If
+        If Simulcast.Language = 5 Then
+            Me.RePromptTOEFL()
+        End If
+        If Simulcast.Language = 6 Then
+            Me.RePromptSAT()
+        End If
+        If Simulcast.Language = 7 Then
+            Me.RePromptCapitals()
+        End If
+        If Simulcast.Language = 8 Then
+            Me.RePromptFilms()
+        End If
+        If Simulcast.Language = 9 Then
+            Me.RePromptAirports()
+        End If
+        If Simulcast.Language = 10 Then
+            Me.RePromptElements()
+        End If
+        If Simulcast.Language = 11 Then
+            Me.RePromptInternet()
+        End If
+    End Sub
+    Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem.Click
+        Dim About As New About
+        About.ShowDialog(Me)
+    End Sub
+    Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
+        ' Clears both counters before the new question. The status label keeps its old text until
+        ' the next answer recomputes it.
+        a = 0
+        c = 0
+        If Simulcast.Language = 1 Then
+            Me.RePromptGRE()
+        End If
+        If Simulcast.Language = 2 Then
+            Me.RePromptSpanish()
+        End If
+        If Simulcast.Language = 3 Then
+            Me.RePromptASVAB()
+        End If
+        If Simulcast.Language = 4 Then
+            Me.RePromptGMAT()
+        End If
+        If Simulcast.Language = 5 Then
+            Me.RePromptTOEFL()
+        End If
+        If Simulcast.Language = 6 Then
+            Me.RePromptSAT()
+        End If
+        If Simulcast.Language = 7 Then
+            Me.RePromptCapitals()
+        End If
+        If Simulcast.Language = 8 Then
+            Me.RePromptFilms()
+        End If
+        If Simulcast.Language = 9 Then
+            Me.RePromptAirports()
+        End If
+        If Simulcast.Language = 10 Then
+            Me.RePromptElements()
+        End If
+        If Simulcast.Language = 11 Then
+            Me.RePromptInternet()
+        End If
+    End Sub
+    ''' <summary>
+    ''' End stops the process at once, and FormClosing and FormClosed are not raised.
+    ''' </summary>
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        End
+    End Sub
+    Private Sub DonationsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DonationsToolStripMenuItem.Click
+        clicked("https://license.ntitles.net/purchase.asp?m=MERCHANT_ID_PLACEHOLDER&u=PRODUCT_ID_PLACEHOLDER")
+    End Sub
+    ''' <summary>
+    ''' On .NET Framework, Process.Start with a web address hands it to the shell, which opens it in
+    ''' the default browser.
+    ''' </summary>
+    Private Sub clicked(ByVal link As String)
+        Diagnostics.Process.Start("https://license.ntitles.net/purchase.asp?m=MERCHANT_ID_PLACEHOLDER&u=PRODUCT_ID_PLACEHOLDER")
+    End Sub
+    Private Sub SpanishToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpanishToolStripMenuItem.Click
+        ' The new list is shown first and the score is cleared after, so a and c start at 0 for
+        ' the first answer in this list.
+        Me.RePromptSpanish()
+        ' The zero score is written as a literal because p() cannot run while a is 0.
+        ToolStripStatusLabel1.Text = "0% = 0 of 0"
+        a = 0
+        c = 0
+    End Sub
+    Private Sub EnglishToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnglishToolStripMenuItem.Click
+        Me.RePromptGRE()
+        ToolStripStatusLabel1.Text = "0% = 0 of 0"
+        a = 0
+        c = 0
+    End Sub
+    ''' <summary>
+    ''' This handler has no Handles clause, so it runs only if attached with AddHandler.
+    ''' </summary>
+    Private Sub ASVABToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.RePromptASVAB()
+        ToolStripStatusLabel1.Text = "0% = 0 of 0"
+        a = 0
+        c = 0
+    End Sub
+    ''' <summary>
+    ''' This handler has no Handles clause, so it runs only if attached with AddHandler.
+    ''' </summary>
+    Private Sub GMATToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.RePromptGMAT()
+        ToolStripStatusLabel1.Text = "0% = 0 of 0"
+        a = 0
+        c = 0
+    End Sub
+    Private Sub AirportsToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AirportsToolStripMenuItem.Click
+        Me.RePromptAirports()
+        ToolStripStatusLabel1.Text = "0% = 0 of 0"
+        a = 0
+        c = 0
+    End Sub
+    Private Sub FilmsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilmsToolStripMenuItem.Click
+        Me.RePromptFilms()
+        ToolStripStatusLabel1.Text = "0% = 0 of 0"
+        a = 0
+        c = 0
+    End Sub
+    Private Sub ElementsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ElementsToolStripMenuItem.Click
+        Me.RePromptElements()
+        ToolStripStatusLabel1.Text = "0% = 0 of 0"
+        a = 0
+        c = 0
+    End Sub
+    Private Sub InternetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InternetToolStripMenuItem.Click
+        Me.RePromptInternet()
+        ToolStripStatusLabel1.Text = "0% = 0 of 0"
+        a = 0
+        c = 0
+    End Sub
+    Private Sub GeographyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GeographyToolStripMenuItem.Click
+        Me.RePromptCapitals()
+        ToolStripStatusLabel1.Text = "0% = 0 of 0"
+        a = 0
+        c = 0
+    End Sub
+    Private Sub ToolStripStatusLabel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripStatusLabel1.Click
+    End Sub
+    Private Sub TOEFLToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TOEFLToolStripMenuItem.Click
+        Me.RePromptTOEFL()
+        ToolStripStatusLabel1.Text = "0% = 0 of 0"
+        a = 0
+        c = 0
+    End Sub
+    Private Sub SATToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SATToolStripMenuItem.Click
+        Me.RePromptSAT()
+        ToolStripStatusLabel1.Text = "0% = 0 of 0"
+        a = 0
+        c = 0
+    End Sub
+    Private Sub GREToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GREToolStripMenuItem.Click
+        Me.RePromptGRE()
+        ToolStripStatusLabel1.Text = "0% = 0 of 0"
+        a = 0
+        c = 0
+    End Sub
+    Private Sub WebsiteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebsiteToolStripMenuItem.Click
+        clicked2("http://www.amazon.com/paypage/PAYPAGE_ID_PLACEHOLDER")
+    End Sub
+    Private Sub clicked2(ByVal link As String)
+        Diagnostics.Process.Start("http://www.amazon.com/paypage/PAYPAGE_ID_PLACEHOLDER")
+    End Sub
+End Class
