@@ -3,9 +3,9 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     'Variables
-    Dim Spanish As Integer
-    Dim Elements As Integer
-    Dim Internet As Integer 'Tells the system what language will be used.
+    Dim Spanish As Integer = 2
+    Dim Elements As Integer = 10
+    Dim Internet As Integer = 11 'Tells the system what language will be used.
     '===============================================================================================================
     'Elements section
     '===============================================================================================================

@@ -442,8 +442,8 @@ Partial Public Class Form1
         About.ShowDialog(Me)
     End Sub
     Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
-        ' Clears both counters before the new question. The status label keeps its old text until
-        ' the next answer recomputes it.
+        ' Clears both counters before the new question, whose RePrompt call then shows the zero
+        ' score because a is 0.
         a = 0
         c = 0
         If Simulcast.Language = 1 Then
@@ -511,19 +511,13 @@ Partial Public Class Form1
         a = 0
         c = 0
     End Sub
-    ''' <summary>
-    ''' This handler has no Handles clause, so it runs only if attached with AddHandler.
-    ''' </summary>
-    Private Sub ASVABToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ASVABToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ASVABToolStripMenuItem.Click
         Me.RePromptASVAB()
         ToolStripStatusLabel1.Text = "0% = 0 of 0"
         a = 0
         c = 0
     End Sub
-    ''' <summary>
-    ''' This handler has no Handles clause, so it runs only if attached with AddHandler.
-    ''' </summary>
-    Private Sub GMATToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GMATToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GMATToolStripMenuItem.Click
         Me.RePromptGMAT()
         ToolStripStatusLabel1.Text = "0% = 0 of 0"
         a = 0

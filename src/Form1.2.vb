@@ -1,6 +1,8 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Dim ASVAB As Integer = 3
+
     ''' <summary>
     ''' RePromptASVAB builds one drill question: it picks five entries, puts their meanings in
     ''' Label1 to Label5, and shows the word for one of them in Label6.
@@ -2270,7 +2272,7 @@ Partial Public Class Form1
 
         ' If no test has been run yet, show an empty score.
 
-2222:   If Total = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0"
+2222:   If a = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0"
 
     End Function
 End Class

@@ -2,13 +2,15 @@ Option Explicit On
 Partial Public Class Form1
     Inherits Form
 
+    Dim GMAT As Integer = 4
+
     ''' <summary>
     ''' RePromptGMAT rebuilds the whole word list, shows five definitions in Label1 to Label5, puts
     ''' the word for one of them in Label6 as the question, centers that word and sets the status
     ''' text. It has no As clause, so it returns Object. Nothing assigns a return value, so every
-    ''' call returns Nothing, and all its effect lands on the form and on the class-level names
-    ''' Answer1 to Answer5, Result and Language. Option Explicit On is set, so those names must be
-    ''' declared outside this function, and they keep their values after it returns. The order of
+    ''' call returns Nothing, and all its effect lands on the form and on Simulcast's members
+    ''' Answer1 to Answer5, Result and Language. Simulcast is declared outside this function, so
+    ''' they keep their values after it returns. The order of
     ''' steps matters: the arrays are filled before any index is read, the five indices exist before
     ''' the labels use them, the question word is picked only after those indices exist, and Label6
     ''' is centered only after its new text is in place.
@@ -1375,30 +1377,30 @@ Partial Public Class Form1
         'This completes I. Compile GMAT Vocabulary and Definitions 
 
         'Add Random 5 Vocabulary items
-        Answer1 = RandomGMATMeaning()
+        Simulcast.Answer1 = RandomGMATMeaning()
         ' Answer1 to Answer5 are used as indices into GMATDefinition and GMAT below, so each must
         ' lie between 0 and 1303. Any other value throws IndexOutOfRangeException at the first
         ' label that reads it, and the labels before it have already been changed by then. The
         ' five draws are separate calls, and nothing here compares them. If two come back equal,
         ' two labels show the same definition and the question word fits both.
-        Answer2 = RandomGMATMeaning()
-        Answer3 = RandomGMATMeaning()
-        Answer4 = RandomGMATMeaning()
-        Answer5 = RandomGMATMeaning()
+        Simulcast.Answer2 = RandomGMATMeaning()
+        Simulcast.Answer3 = RandomGMATMeaning()
+        Simulcast.Answer4 = RandomGMATMeaning()
+        Simulcast.Answer5 = RandomGMATMeaning()
 
         'IV. Translate Language Selection into Variable for Arrays
-        Language = Me.GMAT
+        Simulcast.Language = Me.GMAT
         'This completes IV. Translate Language Selection into Variable for Arrays
 
         'V. Print Vocabulary List on Page - Print 5 terms/definitions
-        Label1.Text = GMATDefinition(Answer1)
+        Label1.Text = GMATDefinition(Simulcast.Answer1)
         ' Label k always gets the definition for Answer k. The question step below relies on this
         ' fixed pairing, so changing which Answer feeds which label means changing the matching If
         ' lines as well.
-        Label2.Text = GMATDefinition(Answer2)
-        Label3.Text = GMATDefinition(Answer3)
-        Label4.Text = GMATDefinition(Answer4)
-        Label5.Text = GMATDefinition(Answer5)
+        Label2.Text = GMATDefinition(Simulcast.Answer2)
+        Label3.Text = GMATDefinition(Simulcast.Answer3)
+        Label4.Text = GMATDefinition(Simulcast.Answer4)
+        Label5.Text = GMATDefinition(Simulcast.Answer5)
         ' This prompt is written on every call and replaces whatever text the status label held
         ' before.
         ToolStripStatusLabel2.Text = "What does the above word mean?"
@@ -1411,17 +1413,17 @@ Partial Public Class Form1
         ' holds the definition of the question word.
         LabelNumber(0) = 0 : LabelNumber(1) = 1 : LabelNumber(2) = 2 : LabelNumber(3) = 3 : LabelNumber(4) = 4
         'Choose 1of 5 words to test (randomly). Remember which was chosen.
-        Result = RandomWord() 'this is the Label number, 0through4, to choose (Choose 1 of 5 words to test (Randomly)) 
+        Simulcast.Result = RandomWord() 'this is the Label number, 0through4, to choose (Choose 1 of 5 words to test (Randomly)) 
         ' These are five separate If statements, not ElseIf, so all five are tested; the
         ' LabelNumber values are distinct, so at most one matches. Example: Result = 2 selects
         ' Answer3, so Label6 shows GMAT(Answer3), the word whose definition is in Label3. If
         ' Result is outside 0 to 4, no test matches and Label6 keeps the text it had before this
         ' call.
-        If LabelNumber(0) = Result Then Label6.Text = GMAT(Answer1)
-        If LabelNumber(1) = Result Then Label6.Text = GMAT(Answer2)
-        If LabelNumber(2) = Result Then Label6.Text = GMAT(Answer3)
-        If LabelNumber(3) = Result Then Label6.Text = GMAT(Answer4)
-        If LabelNumber(4) = Result Then Label6.Text = GMAT(Answer5)
+        If LabelNumber(0) = Simulcast.Result Then Label6.Text = GMAT(Simulcast.Answer1)
+        If LabelNumber(1) = Simulcast.Result Then Label6.Text = GMAT(Simulcast.Answer2)
+        If LabelNumber(2) = Simulcast.Result Then Label6.Text = GMAT(Simulcast.Answer3)
+        If LabelNumber(3) = Simulcast.Result Then Label6.Text = GMAT(Simulcast.Answer4)
+        If LabelNumber(4) = Simulcast.Result Then Label6.Text = GMAT(Simulcast.Answer5)
         ' This runs after Label6.Text is set, so that when the label sizes itself to its text, the
         ' width used is the new word's. The / operator always yields a Double, and assigning it to
         ' the Integer Left rounds, with halves going to the nearest even number. Example: a form
@@ -1430,10 +1432,10 @@ Partial Public Class Form1
         ' not ClientSize.Width. A label wider than the form gives a negative Left: 800 and 900
         ' give −50, and the first 50 pixels of the word lie past the left edge.
         Label6.Left = (Me.Width / 2) - (Label6.Width / 2)
-        ' The status text is reset only when CorrectQuestionsAnsweredGMAT is 0. For any other
+        ' The status text is reset only when a is 0. For any other
         ' value this function leaves ToolStripStatusLabel1 as it was, so the score shown there
         ' carries across calls.
-        If CorrectQuestionsAnsweredGMAT = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0"
+        If a = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0"
     End Function
 
 End Class

@@ -12,7 +12,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Copied into Simulcast.Language each time a question is built.
     ''' </summary>
-    Dim TOEFL As Integer
+    Dim TOEFL As Integer = 5
 
     ''' <summary>
     ''' Label1 to Label5 show the five candidate definitions in answer order; Label6 shows the word

@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' SAT is copied onto Simulcast.Language for each question. Only while a is 0 does RePromptSAT
     ''' reset the score text.
     ''' </summary>
-    Dim SAT As Integer
+    Dim SAT As Integer = 6
 
 #End Region
 #Region "Prompts"

@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Dim Capitals As Integer
+    Dim Capitals As Integer = 7
 
     ''' <summary>
     ''' Builds one question. Capital holds the region shown and Answer holds its capital city at the

@@ -4,7 +4,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Copied into Simulcast.Language on every RePromptFilms call. This method never changes it.
     ''' </summary>
-    Private Films As Integer
+    Private Films As Integer = 8
 
     ''' <summary>
     ''' Builds the film tables, picks five film indexes, shows their years and shows the title of

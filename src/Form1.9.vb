@@ -6,6 +6,8 @@ Imports System.Data.OleDb
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Dim Airports As Integer = 9
+
     ''' <summary>
     ''' Builds the city and code tables, draws five table indices, shows their codes in Label1 to
     ''' Label5, then picks one of those five slots and shows that slot's city in Label6 as the
@@ -2684,8 +2686,8 @@ Partial Public Class Form1
         ' Width of 151 give 400 - 75.5 = 324.5, which VB rounds to even as 324.
         Label6.Left = (Me.Width / 2) - (Label6.Width / 2)
 
-        ' Only a Score of 0 resets the status line to its zero text. Any other Score leaves
+        ' Only an a of 0 resets the status line to its zero text. Any other a leaves
         ' ToolStripStatusLabel1 as this function found it.
-        If Score = 0 Then : ToolStripStatusLabel1.Text = ("0% = 0 of 0") : End If
+        If a = 0 Then : ToolStripStatusLabel1.Text = ("0% = 0 of 0") : End If
     End Function
 End Class

@@ -1,0 +1,2 @@
+Public Class Wrong
+End Class
