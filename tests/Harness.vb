@@ -4,14 +4,21 @@
 ''' </summary>
 Friend Module Harness
     Sub WithForm(ByVal body As Action(Of Form1))
+        OnOwnThread(
+            Sub()
+                Using form As New Form1
+                    form.Show()
+                    body(form)
+                End Using
+            End Sub)
+    End Sub
+
+    Sub OnOwnThread(ByVal body As Action)
         Dim failure As Exception = Nothing
         Dim thread As New Threading.Thread(
             Sub()
                 Try
-                    Using form As New Form1
-                        form.Show()
-                        body(form)
-                    End Using
+                    body()
                 Catch ex As Exception
                     failure = ex
                 End Try

@@ -3,15 +3,27 @@ Public Class QuizTests
     Private Const WordPrompt As String = "What does the above word mean?"
 
     <Fact>
-    Sub ShowingTheFormAsksAGREWord()
-        WithForm(
-            Sub(form)
-                AssertQuestionShown(form, GREPrompt)
-                Assert.Equal("0% = 0 of 0", form.ToolStripStatusLabel1.Text)
+    Sub StartingTheProgramShowsAGREQuestion()
+        OnOwnThread(
+            Sub()
+                Dim main As Form1 = Nothing
+                Using tick As New Timer With {.Interval = 50}
+                    AddHandler tick.Tick,
+                        Sub()
+                            tick.Stop()
+                            main = Application.OpenForms.OfType(Of Form1).Single()
+                            AssertQuestionShown(main, GREPrompt)
+                            Assert.Equal("0% = 0 of 0", main.ToolStripStatusLabel1.Text)
+                            main.Close()
+                        End Sub
+                    tick.Start()
+                    GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})
+                End Using
+                Assert.NotNull(main)
             End Sub)
     End Sub
 
-    '''<summary>GRE and Spanish write the question through Simulcast as the other lists do.</summary>
+    ''' <summary>GRE and Spanish write the question through Simulcast as the other lists do.</summary>
     <Fact>
     Sub AWrongPickIsCountedAndARightOneBringsTheNextQuestion()
         WithForm(
