@@ -481,9 +481,11 @@ Partial Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' End stops the process at once, and FormClosing and FormClosed are not raised.
+    ''' NotifyIcon1 is disposed first, so its icon leaves the tray before the process does; End
+    ''' then stops the process at once, and FormClosing and FormClosed are not raised.
     ''' </summary>
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        NotifyIcon1.Dispose()
         End
     End Sub
     Private Sub DonationsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DonationsToolStripMenuItem.Click

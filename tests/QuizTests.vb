@@ -91,6 +91,18 @@ Public Class QuizTests
             End Sub)
     End Sub
 
+    ''' <summary>Raises NotifyIcon1's DoubleClick as the system tray does.</summary>
+    <Fact>
+    Sub DoubleClickingTheTrayIconShowsAGREQuestion()
+        WithForm(
+            Sub(form)
+                form.FilmsToolStripMenuItem.PerformClick()
+                GetType(NotifyIcon).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.NotifyIcon1, {EventArgs.Empty})
+                AssertQuestionShown(form, GREPrompt)
+                Assert.Equal(1, Question(form).Language)
+            End Sub)
+    End Sub
+
     <Fact>
     Sub HelpShowsTheTitleAndVersionAndOKCloses()
         Dim program = GetType(Form1).Assembly
