@@ -1130,7 +1130,7 @@ Partial Public Class Form1
 1110:   ASVABMeanings(10) = "to give support to"
 1111:   ASVABMeanings(11) = "to put off to a later time"
 1112:   ASVABMeanings(12) = "skillful"
-1113:   ASVABMeanings(13) = "to put off to a later time"
+1113:   ASVABMeanings(13) = "to speak in favor of"
 1114:   ASVABMeanings(14) = "having to do with beauty"
 1115:   ASVABMeanings(15) = "abundance; wealth"
 1116:   ASVABMeanings(16) = "a list of things to be discussed or done"

@@ -178,10 +178,8 @@ Partial Public Class Form1
         Capital(158) = "France"
         Capital(159) = "Gabon"
         Capital(160) = "Gambia"
-        ' This region name also appears at index 9 with a different capital. The question text
-        ' alone cannot tell the two apart, because the right answer is tied to the index and not
-        ' to the name.
-        Capital(161) = "Georgia"
+        ' Index 9 is the US state of Georgia, so this name says that it is the country.
+        Capital(161) = "Georgia (country)"
         Capital(162) = "Germany"
         Capital(163) = "Ghana"
         Capital(164) = "Greece"

@@ -73,4 +73,12 @@ Friend Module Harness
             Assert.NotEqual("", label.Text)
         Next
     End Sub
+    ''' <summary>Asks item's questions until word is shown, and returns the meaning on the right label.</summary>
+    Function MeaningShownWith(ByVal form As Form1, ByVal item As ToolStripMenuItem, ByVal word As String) As String
+        For tries = 1 To 100000
+            item.PerformClick()
+            If form.Label6.Text = word Then Return {form.Label1, form.Label2, form.Label3, form.Label4, form.Label5}(Question(form).Result).Text
+        Next
+        Return "(not shown)"
+    End Function
 End Module

@@ -121,4 +121,16 @@ Public Class QuizTests
                 Assert.Equal("Version " & program.GetName().Version.ToString(), shown.VersionLabel.Text)
             End Sub)
     End Sub
+    <Fact>
+    Sub AWordIsShownWithItsOwnMeaning()
+        WithForm(
+            Sub(form)
+                Assert.Equal("to speak in favor of", MeaningShownWith(form, form.ASVABToolStripMenuItem, "advocate"))
+                Assert.Equal("an observable fact or event; an extraordinary thing or person", MeaningShownWith(form, form.GMATToolStripMenuItem, "phenomenon"))
+                Assert.Equal("spreading unchecked; widespread", MeaningShownWith(form, form.GMATToolStripMenuItem, "rampant"))
+                Assert.Equal("a fortified embankment; to defend; to shield", MeaningShownWith(form, form.GMATToolStripMenuItem, "rampart"))
+                Assert.Equal("of the body; bodily; material", MeaningShownWith(form, form.GREToolStripMenuItem, "corporeal"))
+                Assert.Equal("spreading unchecked; widespread", MeaningShownWith(form, form.GREToolStripMenuItem, "rampant"))
+            End Sub)
+    End Sub
 End Class
