@@ -2628,23 +2628,23 @@ Partial Public Class Form1
         ' All five draws happen before any label is filled. Each value is later used as an index
         ' into Code and Airport, so it must lie between 0 and 2572, or the label lines below throw
         ' IndexOutOfRangeException.
-        Simulcast.Answer1 = RandomAirportsMeaning()
-        Simulcast.Answer2 = RandomAirportsMeaning()
-        Simulcast.Answer3 = RandomAirportsMeaning()
-        Simulcast.Answer4 = RandomAirportsMeaning()
-        Simulcast.Answer5 = RandomAirportsMeaning()
+        Question.Answer1 = RandomAirportsMeaning()
+        Question.Answer2 = RandomAirportsMeaning()
+        Question.Answer3 = RandomAirportsMeaning()
+        Question.Answer4 = RandomAirportsMeaning()
+        Question.Answer5 = RandomAirportsMeaning()
         ' This is set only after all five draws return. If a draw throws, Language keeps whatever
         ' value it had before.
-        Simulcast.Language = Airports
+        Question.Language = Airports
 
         ' Slot order is fixed: the first slot shows in Label1, the second in Label2, and so on
         ' through Label5. The check below relies on the same order, so these five lines must stay
         ' lined up with Answer1 to Answer5.
-        Label1.Text = Code(Simulcast.Answer1)
-        Label2.Text = Code(Simulcast.Answer2)
-        Label3.Text = Code(Simulcast.Answer3)
-        Label4.Text = Code(Simulcast.Answer4)
-        Label5.Text = Code(Simulcast.Answer5)
+        Label1.Text = Code(Question.Answer1)
+        Label2.Text = Code(Question.Answer2)
+        Label3.Text = Code(Question.Answer3)
+        Label4.Text = Code(Question.Answer4)
+        Label5.Text = Code(Question.Answer5)
 
 
         ' The question text is the same for every airport round; only Label6 changes.
@@ -2660,24 +2660,24 @@ Partial Public Class Form1
         ' Result picks which of the five shown codes is the right one. Only 0 to 4 match a branch
         ' below. Any other value leaves Label6 showing the city from the previous question while
         ' the five codes are new.
-        Simulcast.Result = RandomWord()
+        Question.Result = RandomWord()
         ' Result 0 means the first slot is correct, so the city shown comes from the same index
         ' whose code is in Label1. For example, if Answer1 were 85, Label1 would show "AMS" and
         ' Label6 "Amsterdam, Netherlands".
-        If Answer(0) = Simulcast.Result Then : Label6.Text = Airport(Simulcast.Answer1)
+        If Answer(0) = Question.Result Then : Label6.Text = Airport(Question.Answer1)
         End If
         ' Result 1 means the second slot: the city shown is paired with the code in Label2.
-        If Answer(1) = Simulcast.Result Then : Label6.Text = Airport(Simulcast.Answer2)
+        If Answer(1) = Question.Result Then : Label6.Text = Airport(Question.Answer2)
         End If
         ' Result 2 means the third slot: Label6 shows Airport(Answer3), whose code is the one in
         ' Label3.
-        If Answer(2) = Simulcast.Result Then : Label6.Text = Airport(Simulcast.Answer3)
+        If Answer(2) = Question.Result Then : Label6.Text = Airport(Question.Answer3)
         End If
         ' Result 3 means the fourth slot: the city shown matches the code in Label4.
-        If Answer(3) = Simulcast.Result Then : Label6.Text = Airport(Simulcast.Answer4)
+        If Answer(3) = Question.Result Then : Label6.Text = Airport(Question.Answer4)
         End If
         ' Result 4 means the fifth slot: the city shown matches the code in Label5.
-        If Answer(4) = Simulcast.Result Then : Label6.Text = Airport(Simulcast.Answer5)
+        If Answer(4) = Question.Result Then : Label6.Text = Airport(Question.Answer5)
         End If
 
         ' Centers the city label on the form's Width after the text is set, because a label that

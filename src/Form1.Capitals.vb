@@ -609,21 +609,21 @@ Partial Public Class Form1
         ' Each index picked here is used in both Answer and Capital, so it must lie in 0 to 290.
         ' Any value outside that range raises IndexOutOfRangeException at the first Label line
         ' below.
-        Simulcast.Answer1 = RandomCapitalsMeaning()
-        Simulcast.Answer2 = RandomCapitalsMeaning()
-        Simulcast.Answer3 = RandomCapitalsMeaning()
-        Simulcast.Answer4 = RandomCapitalsMeaning()
-        Simulcast.Answer5 = RandomCapitalsMeaning()
-        Simulcast.Language = Capitals
+        Question.Answer1 = RandomCapitalsMeaning()
+        Question.Answer2 = RandomCapitalsMeaning()
+        Question.Answer3 = RandomCapitalsMeaning()
+        Question.Answer4 = RandomCapitalsMeaning()
+        Question.Answer5 = RandomCapitalsMeaning()
+        Question.Language = Capitals
         ' The boxes show capitals, not regions. Some capitals appear under more than one index:
         ' London at 69 and 280, Washington at 51 and 281, Canberra at 87 and 106, Kingston at 97
         ' and 181, Victoria at 68 and 250, and St. John’s at 63 and 103. Two boxes can therefore
         ' show the same text while standing for different regions.
-        Label1.Text = Answer(Simulcast.Answer1)
-        Label2.Text = Answer(Simulcast.Answer2)
-        Label3.Text = Answer(Simulcast.Answer3)
-        Label4.Text = Answer(Simulcast.Answer4)
-        Label5.Text = Answer(Simulcast.Answer5)
+        Label1.Text = Answer(Question.Answer1)
+        Label2.Text = Answer(Question.Answer2)
+        Label3.Text = Answer(Question.Answer3)
+        Label4.Text = Answer(Question.Answer4)
+        Label5.Text = Answer(Question.Answer5)
         ToolStripStatusLabel2.Text = "What is the capital city of this region?"
         ' Maps each box position to the number Result is compared with: 0 for Label1 through 4 for
         ' Label5.
@@ -633,15 +633,15 @@ Partial Public Class Form1
         Answers(2) = 2 '--Third Box
         Answers(3) = 3 '--Fourth Box
         Answers(4) = 4 '--Fifth Box
-        Simulcast.Result = RandomWord()
+        Question.Result = RandomWord()
         ' Only the box whose position equals Result puts its region into Label6, and that makes it
         ' the correct box for this question. If Result falls outside 0 to 4, none of these lines
         ' runs and Label6 keeps the region from the previous question.
-        If Answers(0) = Simulcast.Result Then Label6.Text = Capital(Simulcast.Answer1)
-        If Answers(1) = Simulcast.Result Then Label6.Text = Capital(Simulcast.Answer2)
-        If Answers(2) = Simulcast.Result Then Label6.Text = Capital(Simulcast.Answer3)
-        If Answers(3) = Simulcast.Result Then Label6.Text = Capital(Simulcast.Answer4)
-        If Answers(4) = Simulcast.Result Then Label6.Text = Capital(Simulcast.Answer5)
+        If Answers(0) = Question.Result Then Label6.Text = Capital(Question.Answer1)
+        If Answers(1) = Question.Result Then Label6.Text = Capital(Question.Answer2)
+        If Answers(2) = Question.Result Then Label6.Text = Capital(Question.Answer3)
+        If Answers(3) = Question.Result Then Label6.Text = Capital(Question.Answer4)
+        If Answers(4) = Question.Result Then Label6.Text = Capital(Question.Answer5)
 
         ' Centres Label6 on the form and runs after Label6.Text is set, so the label's width for
         ' the new region is used if the label sizes to its text. Me.Width is the outer width,

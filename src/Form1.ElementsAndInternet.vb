@@ -18,31 +18,31 @@ Partial Public Class Form1
         Dim Text() As String = {"Ac", "Al", "Am", "Sb", "Ar", "As", "At", "Ba", "Bk", "Be", "Bi", "Bh", "B", "Br", "Cd", "Ca", "Cf", "C", "Ce", "Cs", "Cl", "Cr", "Co", "Cu", "Cm", "Db", "Dy", "Es", "Er", "Eu", "Fm", "F", "Fr", "Gd", "Ga", "Ge", "Au", "Hf", "Hs", "He", "Ho", "H", "In", "I", "Ir", "Fe", "Kr", "La", "Lr", "Pb", "Li", "Lu", "Mg", "Mn", "Mt", "Md", "Hg", "Mo", "Nd", "Ne", "Np", "Ni", "Nb", "N", "No", "Os", "O", "Pd", "P", "Pt", "Pu", "Po", "K", "Pr", "Pm", "Pa", "Ra", "Rn", "Re", "Rh", "Rb", "Ru", "Rf", "Sm", "Sc", "Sg", "Se", "Si", "Ag", "Na", "Sr", "S", "Ta", "Tc", "Te", "Tb", "Tl", "Th", "Tm", "Sn", "Ti", "W", "U", "V", "Xe", "Yb", "Y", "Zn", "Zr"}
         ' The five picks are drawn separately, so nothing stops two labels from showing the same
         ' symbol.
-        Simulcast.Answer1 = RandomElementsMeaning()
-        Simulcast.Answer2 = RandomElementsMeaning()
-        Simulcast.Answer3 = RandomElementsMeaning()
-        Simulcast.Answer4 = RandomElementsMeaning()
-        Simulcast.Answer5 = RandomElementsMeaning()
-        Simulcast.Language = Elements
+        Question.Answer1 = RandomElementsMeaning()
+        Question.Answer2 = RandomElementsMeaning()
+        Question.Answer3 = RandomElementsMeaning()
+        Question.Answer4 = RandomElementsMeaning()
+        Question.Answer5 = RandomElementsMeaning()
+        Question.Language = Elements
         ' Each label shows the Text entry at its own index. Label6 later shows the Fact entry for
         ' one of these same five indexes, so the answer is always among the choices.
-        Label1.Text = Text(Simulcast.Answer1) 'Determines the choices that are given to the user for their answer. Label1
-        Label2.Text = Text(Simulcast.Answer2)
-        Label3.Text = Text(Simulcast.Answer3)
-        Label4.Text = Text(Simulcast.Answer4)
-        Label5.Text = Text(Simulcast.Answer5)
+        Label1.Text = Text(Question.Answer1) 'Determines the choices that are given to the user for their answer. Label1
+        Label2.Text = Text(Question.Answer2)
+        Label3.Text = Text(Question.Answer3)
+        Label4.Text = Text(Question.Answer4)
+        Label5.Text = Text(Question.Answer5)
         ToolStripStatusLabel2.Text = "What is the symbol of this element?" 'Explains how to play.
         Dim numbers() As Integer = {0, 1, 2, 3, 4}
-        ' The chosen slot is stored in Simulcast.Result, so a later check can compare the clicked
+        ' The chosen slot is stored in Question.Result, so a later check can compare the clicked
         ' label against it.
-        Simulcast.Result = RandomWord()
+        Question.Result = RandomWord()
         ' Only a Result of 0 to 4 matches one of these lines. Any other value matches none, and
         ' Label6 keeps the prompt from the previous round.
-        If numbers(0) = Simulcast.Result Then Label6.Text = Fact(Simulcast.Answer1)
-        If numbers(1) = Simulcast.Result Then Label6.Text = Fact(Simulcast.Answer2) 'The 5 numbers generated above will assign 1 of the 5 choices to become the answer.
-        If numbers(2) = Simulcast.Result Then Label6.Text = Fact(Simulcast.Answer3)
-        If numbers(3) = Simulcast.Result Then Label6.Text = Fact(Simulcast.Answer4)
-        If numbers(4) = Simulcast.Result Then Label6.Text = Fact(Simulcast.Answer5)
+        If numbers(0) = Question.Result Then Label6.Text = Fact(Question.Answer1)
+        If numbers(1) = Question.Result Then Label6.Text = Fact(Question.Answer2) 'The 5 numbers generated above will assign 1 of the 5 choices to become the answer.
+        If numbers(2) = Question.Result Then Label6.Text = Fact(Question.Answer3)
+        If numbers(3) = Question.Result Then Label6.Text = Fact(Question.Answer4)
+        If numbers(4) = Question.Result Then Label6.Text = Fact(Question.Answer5)
         ' This runs after Label6.Text is set, so any width change from the new text is included.
         ' For example, a form width of 400 and a label width of 100 give Left = 200 - 50 = 150.
         ' The halves are Double and are converted back to an Integer.
@@ -62,27 +62,27 @@ Partial Public Class Form1
         Dim Text() As String = {".af", ".al", ".dz", ".as", ".ad", ".ao", ".ai", ".aq", ".ag", ".ar", ".am", ".aw", ".au", ".at", ".az", ".bs", ".bh", ".bd", ".bb", ".by", ".be", ".bz", ".bj", ".bm", ".bo", ".ba", ".bw", ".bv", ".br", ".io", ".vg", ".bn", ".bg", ".bf", ".bi", ".bt", ".kh", ".cm", ".ca", ".cv", ".ky", ".cf", ".td", ".cl", ".cn", ".cx", ".cc", ".co", ".km", ".cg", ".ck", ".cr", ".hr", ".cu", ".cy", ".cz", ".cs", ".dk", ".dj", ".dm", ".do", ".tp", ".ec", ".eg", ".sv", ".gq", ".ee", ".et", ".fk", ".fo", ".fj", ".fi", ".fr", ".fx", ".tf", ".ga", ".gm", ".ge", ".de", ".gh", ".gi", ".gb", ".gr", ".gl", ".gd", ".gp", ".gu", ".gt", ".gn", ".gw", ".gy", ".gf", ".ht", ".hm", ".hn", ".hk", ".hu", ".is", ".in", ".id", ".ir", ".iq", ".ie", ".il", ".it", ".ci", ".jm", ".jp", ".jo", ".kz", ".ke", ".kg", ".ki", ".kw", ".la", ".lv", ".lb", ".ls", ".lr", ".ly", ".li", ".lt", ".lu", ".mo", ".mg", ".mw", ".my", ".mv", ".ml", ".mt", ".mh", ".mq", ".mr", ".mu", ".mx", ".fm", ".md", ".mc", ".mn", ".ms", ".ma", ".mz", ".mm", ".na", ".nr", ".np", ".an", ".nl", ".nt", ".nc", ".nz", ".ni", ".ne", ".ng", ".nu", ".nf", ".kp", ".mp", ".no", ".om", ".pk", ".pw", ".pa", ".pg", ".py", ".pe", ".ph", ".pn", ".pl", ".pf", ".pt", ".qa", ".re", ".ro", ".ru", ".rw", ".lc", ".ws", ".sm", ".sa", ".sn", ".sc", ".sl", ".sg", ".sk", ".si", ".sb", ".so", ".za", ".kr", ".su", ".es", ".lk", ".sh", ".kn", ".pm", ".st", ".vc", ".sd", ".sr", ".sj", ".sz", ".se", ".ch", ".sy", ".tj", ".tw", ".tz", ".th", ".tg", ".tk", ".to", ".tt", ".tn", ".tr", ".tm", ".tc", ".tv", ".ug", ".ua", ".ae", ".uk", ".us", ".uy", ".um", ".uz", ".vu", ".va", ".ve", ".vn", ".wf", ".eh", ".ye", ".yu", ".zr", ".zm", ".zw"}
         ' As with the elements, the five picks are independent, so the same extension can appear
         ' twice.
-        Simulcast.Answer1 = RandomInternetMeaning()
-        Simulcast.Answer2 = RandomInternetMeaning()
-        Simulcast.Answer3 = RandomInternetMeaning()
-        Simulcast.Answer4 = RandomInternetMeaning()
-        Simulcast.Answer5 = RandomInternetMeaning()
-        Simulcast.Language = Internet
-        Label1.Text = Text(Simulcast.Answer1) 'Determines the choices that are given to the user for their answer. Label1
-        Label2.Text = Text(Simulcast.Answer2)
-        Label3.Text = Text(Simulcast.Answer3)
-        Label4.Text = Text(Simulcast.Answer4)
-        Label5.Text = Text(Simulcast.Answer5)
+        Question.Answer1 = RandomInternetMeaning()
+        Question.Answer2 = RandomInternetMeaning()
+        Question.Answer3 = RandomInternetMeaning()
+        Question.Answer4 = RandomInternetMeaning()
+        Question.Answer5 = RandomInternetMeaning()
+        Question.Language = Internet
+        Label1.Text = Text(Question.Answer1) 'Determines the choices that are given to the user for their answer. Label1
+        Label2.Text = Text(Question.Answer2)
+        Label3.Text = Text(Question.Answer3)
+        Label4.Text = Text(Question.Answer4)
+        Label5.Text = Text(Question.Answer5)
         ToolStripStatusLabel2.Text = "What is the internet extension of this region?" 'Explains how to play.
         Dim numbers() As Integer = {0, 1, 2, 3, 4}
-        Simulcast.Result = RandomWord()
+        Question.Result = RandomWord()
         ' If Result is outside 0 to 4, none of these lines match and Label6 keeps its earlier
         ' text.
-        If numbers(0) = Simulcast.Result Then Label6.Text = Fact(Simulcast.Answer1)
-        If numbers(1) = Simulcast.Result Then Label6.Text = Fact(Simulcast.Answer2) 'The 5 numbers generated above will assign 1 of the 5 choices to become the answer.
-        If numbers(2) = Simulcast.Result Then Label6.Text = Fact(Simulcast.Answer3)
-        If numbers(3) = Simulcast.Result Then Label6.Text = Fact(Simulcast.Answer4)
-        If numbers(4) = Simulcast.Result Then Label6.Text = Fact(Simulcast.Answer5)
+        If numbers(0) = Question.Result Then Label6.Text = Fact(Question.Answer1)
+        If numbers(1) = Question.Result Then Label6.Text = Fact(Question.Answer2) 'The 5 numbers generated above will assign 1 of the 5 choices to become the answer.
+        If numbers(2) = Question.Result Then Label6.Text = Fact(Question.Answer3)
+        If numbers(3) = Question.Result Then Label6.Text = Fact(Question.Answer4)
+        If numbers(4) = Question.Result Then Label6.Text = Fact(Question.Answer5)
         ' This stays after the Label6.Text assignment so the centring uses the width of the new
         ' prompt.
         Label6.Left = ((Me.Width) / 2) - (Label6.Width / 2) 'Moves label6 to a centered location.
@@ -99,26 +99,26 @@ Partial Public Class Form1
         Dim Text() As String = {"cat1", "cat2", "cat3", "cat4", "cat5"}
         ' The five choices come from these five entries, so repeats are likely with a pool this
         ' small.
-        Simulcast.Answer1 = RandomSpanishMeaning()
-        Simulcast.Answer2 = RandomSpanishMeaning()
-        Simulcast.Answer3 = RandomSpanishMeaning()
-        Simulcast.Answer4 = RandomSpanishMeaning()
-        Simulcast.Answer5 = RandomSpanishMeaning()
-        Simulcast.Language = Spanish
-        Label1.Text = Text(Simulcast.Answer1) 'Determines the choices that are given to the user for their answer. Label1
-        Label2.Text = Text(Simulcast.Answer2)
-        Label3.Text = Text(Simulcast.Answer3)
-        Label4.Text = Text(Simulcast.Answer4)
-        Label5.Text = Text(Simulcast.Answer5)
+        Question.Answer1 = RandomSpanishMeaning()
+        Question.Answer2 = RandomSpanishMeaning()
+        Question.Answer3 = RandomSpanishMeaning()
+        Question.Answer4 = RandomSpanishMeaning()
+        Question.Answer5 = RandomSpanishMeaning()
+        Question.Language = Spanish
+        Label1.Text = Text(Question.Answer1) 'Determines the choices that are given to the user for their answer. Label1
+        Label2.Text = Text(Question.Answer2)
+        Label3.Text = Text(Question.Answer3)
+        Label4.Text = Text(Question.Answer4)
+        Label5.Text = Text(Question.Answer5)
         ToolStripStatusLabel2.Text = "What does the above word mean?" 'Explains how to play.
         Dim numbers() As Integer = {0, 1, 2, 3, 4}
-        Simulcast.Result = RandomWord()
+        Question.Result = RandomWord()
         ' Only the slot matching Result, from 0 to 4, sets Label6.
-        If numbers(0) = Simulcast.Result Then Label6.Text = Fact(Simulcast.Answer1)
-        If numbers(1) = Simulcast.Result Then Label6.Text = Fact(Simulcast.Answer2) 'The 5 numbers generated above will assign 1 of the 5 choices to become the answer.
-        If numbers(2) = Simulcast.Result Then Label6.Text = Fact(Simulcast.Answer3)
-        If numbers(3) = Simulcast.Result Then Label6.Text = Fact(Simulcast.Answer4)
-        If numbers(4) = Simulcast.Result Then Label6.Text = Fact(Simulcast.Answer5)
+        If numbers(0) = Question.Result Then Label6.Text = Fact(Question.Answer1)
+        If numbers(1) = Question.Result Then Label6.Text = Fact(Question.Answer2) 'The 5 numbers generated above will assign 1 of the 5 choices to become the answer.
+        If numbers(2) = Question.Result Then Label6.Text = Fact(Question.Answer3)
+        If numbers(3) = Question.Result Then Label6.Text = Fact(Question.Answer4)
+        If numbers(4) = Question.Result Then Label6.Text = Fact(Question.Answer5)
         Label6.Left = ((Me.Width) / 2) - (Label6.Width / 2) 'Moves label6 to a centered location.
         If a = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0" ' Make .Text appear when form loads. Otherwise the Text self waits until after the 1st click.
     End Function

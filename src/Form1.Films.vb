@@ -2,13 +2,13 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Copied into Simulcast.Language on every RePromptFilms call. This method never changes it.
+    ''' Copied into Question.Language on every RePromptFilms call. This method never changes it.
     ''' </summary>
     Private Films As Integer = 8
 
     ''' <summary>
     ''' Builds the film tables, picks five film indexes, shows their years and shows the title of
-    ''' one of them. The labels, Simulcast and the status text are the only effects. No return type
+    ''' one of them. The labels, Question and the status text are the only effects. No return type
     ''' is declared and no value is assigned, so callers get Nothing back.
     ''' </summary>
     Private Function RePromptFilms()
@@ -773,24 +773,24 @@ Partial Public Class Form1
 
         ' Each Answer is used directly as an index into years and titles, so it must fall within 0
         ' to 370. An index outside that range throws IndexOutOfRangeException at the label
-        ' assignments below. By then the five answers are already stored in Simulcast, but the
+        ' assignments below. By then the five answers are already stored in Question, but the
         ' labels still show the previous round. Nothing here stops two slots from getting the same
         ' index.
-        Simulcast.Answer1 = RandomFilmsMeaning()
-        Simulcast.Answer2 = RandomFilmsMeaning()
-        Simulcast.Answer3 = RandomFilmsMeaning()
-        Simulcast.Answer4 = RandomFilmsMeaning()
-        Simulcast.Answer5 = RandomFilmsMeaning()
-        ' This runs on every call, so Simulcast.Language always matches Films as it was when the
+        Question.Answer1 = RandomFilmsMeaning()
+        Question.Answer2 = RandomFilmsMeaning()
+        Question.Answer3 = RandomFilmsMeaning()
+        Question.Answer4 = RandomFilmsMeaning()
+        Question.Answer5 = RandomFilmsMeaning()
+        ' This runs on every call, so Question.Language always matches Films as it was when the
         ' question was built.
-        Simulcast.Language = Films
+        Question.Language = Films
         ' The slot order must stay the same: Label1 to Answer1, and so on through Label5 to
         ' Answer5. The title chosen below is matched to a label only through this pairing.
-        Label1.Text = years(Simulcast.Answer1)
-        Label2.Text = years(Simulcast.Answer2)
-        Label3.Text = years(Simulcast.Answer3)
-        Label4.Text = years(Simulcast.Answer4)
-        Label5.Text = years(Simulcast.Answer5)
+        Label1.Text = years(Question.Answer1)
+        Label2.Text = years(Question.Answer2)
+        Label3.Text = years(Question.Answer3)
+        Label4.Text = years(Question.Answer4)
+        Label5.Text = years(Question.Answer5)
         ToolStripStatusLabel2.Text = "What year was this film released?"
         ' b holds 0 to 4, so b(i) equals i, and each test below reads as "Result = slot number".
         ' Slot number k (0-based) corresponds to AnswerK+1 and LabelK+1.
@@ -803,15 +803,15 @@ Partial Public Class Form1
         ' Result picks which of the five slots holds the correct film. If it is outside 0 to 4,
         ' none of the tests below match and Label6 keeps the previous title, which no longer
         ' belongs to any of the new years.
-        Simulcast.Result = RandomWord()
+        Question.Result = RandomWord()
         ' Only one of these five tests can be true, because the b values all differ. The title is
         ' taken from the same index whose year the matching label shows. For example, when Result
         ' is 2, Label6 gets titles(Answer3) and Label3 shows the correct year.
-        If b(0) = Simulcast.Result Then Label6.Text = titles(Simulcast.Answer1)
-        If b(1) = Simulcast.Result Then Label6.Text = titles(Simulcast.Answer2)
-        If b(2) = Simulcast.Result Then Label6.Text = titles(Simulcast.Answer3)
-        If b(3) = Simulcast.Result Then Label6.Text = titles(Simulcast.Answer4)
-        If b(4) = Simulcast.Result Then Label6.Text = titles(Simulcast.Answer5)
+        If b(0) = Question.Result Then Label6.Text = titles(Question.Answer1)
+        If b(1) = Question.Result Then Label6.Text = titles(Question.Answer2)
+        If b(2) = Question.Result Then Label6.Text = titles(Question.Answer3)
+        If b(3) = Question.Result Then Label6.Text = titles(Question.Answer4)
+        If b(4) = Question.Result Then Label6.Text = titles(Question.Answer5)
         ' This centres the title horizontally on the form's outer Width. It runs after the text is
         ' set so that Width reflects the new title if the label sizes itself to its text. The "/"
         ' operator gives a Double, which is rounded to the nearest even integer when stored in

@@ -8,8 +8,8 @@ Partial Public Class Form1
     ''' RePromptGMAT rebuilds the whole word list, shows five definitions in Label1 to Label5, puts
     ''' the word for one of them in Label6 as the question, centers that word and sets the status
     ''' text. It has no As clause, so it returns Object. Nothing assigns a return value, so every
-    ''' call returns Nothing, and all its effect lands on the form and on Simulcast's members
-    ''' Answer1 to Answer5, Result and Language. Simulcast is declared outside this function, so
+    ''' call returns Nothing, and all its effect lands on the form and on Question's members
+    ''' Answer1 to Answer5, Result and Language. Question is declared outside this function, so
     ''' they keep their values after it returns. The order of
     ''' steps matters: the arrays are filled before any index is read, the five indices exist before
     ''' the labels use them, the question word is picked only after those indices exist, and Label6
@@ -1377,30 +1377,30 @@ Partial Public Class Form1
         'This completes I. Compile GMAT Vocabulary and Definitions 
 
         'Add Random 5 Vocabulary items
-        Simulcast.Answer1 = RandomGMATMeaning()
+        Question.Answer1 = RandomGMATMeaning()
         ' Answer1 to Answer5 are used as indices into GMATDefinition and GMAT below, so each must
         ' lie between 0 and 1303. Any other value throws IndexOutOfRangeException at the first
         ' label that reads it, and the labels before it have already been changed by then. The
         ' five draws are separate calls, and nothing here compares them. If two come back equal,
         ' two labels show the same definition and the question word fits both.
-        Simulcast.Answer2 = RandomGMATMeaning()
-        Simulcast.Answer3 = RandomGMATMeaning()
-        Simulcast.Answer4 = RandomGMATMeaning()
-        Simulcast.Answer5 = RandomGMATMeaning()
+        Question.Answer2 = RandomGMATMeaning()
+        Question.Answer3 = RandomGMATMeaning()
+        Question.Answer4 = RandomGMATMeaning()
+        Question.Answer5 = RandomGMATMeaning()
 
         'IV. Translate Language Selection into Variable for Arrays
-        Simulcast.Language = Me.GMAT
+        Question.Language = Me.GMAT
         'This completes IV. Translate Language Selection into Variable for Arrays
 
         'V. Print Vocabulary List on Page - Print 5 terms/definitions
-        Label1.Text = GMATDefinition(Simulcast.Answer1)
+        Label1.Text = GMATDefinition(Question.Answer1)
         ' Label k always gets the definition for Answer k. The question step below relies on this
         ' fixed pairing, so changing which Answer feeds which label means changing the matching If
         ' lines as well.
-        Label2.Text = GMATDefinition(Simulcast.Answer2)
-        Label3.Text = GMATDefinition(Simulcast.Answer3)
-        Label4.Text = GMATDefinition(Simulcast.Answer4)
-        Label5.Text = GMATDefinition(Simulcast.Answer5)
+        Label2.Text = GMATDefinition(Question.Answer2)
+        Label3.Text = GMATDefinition(Question.Answer3)
+        Label4.Text = GMATDefinition(Question.Answer4)
+        Label5.Text = GMATDefinition(Question.Answer5)
         ' This prompt is written on every call and replaces whatever text the status label held
         ' before.
         ToolStripStatusLabel2.Text = "What does the above word mean?"
@@ -1413,17 +1413,17 @@ Partial Public Class Form1
         ' holds the definition of the question word.
         LabelNumber(0) = 0 : LabelNumber(1) = 1 : LabelNumber(2) = 2 : LabelNumber(3) = 3 : LabelNumber(4) = 4
         'Choose 1of 5 words to test (randomly). Remember which was chosen.
-        Simulcast.Result = RandomWord() 'this is the Label number, 0through4, to choose (Choose 1 of 5 words to test (Randomly)) 
+        Question.Result = RandomWord() 'this is the Label number, 0through4, to choose (Choose 1 of 5 words to test (Randomly)) 
         ' These are five separate If statements, not ElseIf, so all five are tested; the
         ' LabelNumber values are distinct, so at most one matches. Example: Result = 2 selects
         ' Answer3, so Label6 shows GMAT(Answer3), the word whose definition is in Label3. If
         ' Result is outside 0 to 4, no test matches and Label6 keeps the text it had before this
         ' call.
-        If LabelNumber(0) = Simulcast.Result Then Label6.Text = GMAT(Simulcast.Answer1)
-        If LabelNumber(1) = Simulcast.Result Then Label6.Text = GMAT(Simulcast.Answer2)
-        If LabelNumber(2) = Simulcast.Result Then Label6.Text = GMAT(Simulcast.Answer3)
-        If LabelNumber(3) = Simulcast.Result Then Label6.Text = GMAT(Simulcast.Answer4)
-        If LabelNumber(4) = Simulcast.Result Then Label6.Text = GMAT(Simulcast.Answer5)
+        If LabelNumber(0) = Question.Result Then Label6.Text = GMAT(Question.Answer1)
+        If LabelNumber(1) = Question.Result Then Label6.Text = GMAT(Question.Answer2)
+        If LabelNumber(2) = Question.Result Then Label6.Text = GMAT(Question.Answer3)
+        If LabelNumber(3) = Question.Result Then Label6.Text = GMAT(Question.Answer4)
+        If LabelNumber(4) = Question.Result Then Label6.Text = GMAT(Question.Answer5)
         ' This runs after Label6.Text is set, so that when the label sizes itself to its text, the
         ' width used is the new word's. The / operator always yields a Double, and assigning it to
         ' the Integer Left rounds, with halves going to the nearest even number. Example: a form

@@ -4300,22 +4300,22 @@ Partial Public Class Form1
         ' fall within 0..2106; anything outside throws IndexOutOfRangeException. Nothing here
         ' prevents two calls from returning the same value. If that happens, two labels show the
         ' same definition and Label6 matches both of them.
-        Simulcast.Answer1 = RandomGREMeaning()
-        Simulcast.Answer2 = RandomGREMeaning()
-        Simulcast.Answer3 = RandomGREMeaning()
-        Simulcast.Answer4 = RandomGREMeaning()
-        Simulcast.Answer5 = RandomGREMeaning()
+        Question.Answer1 = RandomGREMeaning()
+        Question.Answer2 = RandomGREMeaning()
+        Question.Answer3 = RandomGREMeaning()
+        Question.Answer4 = RandomGREMeaning()
+        Question.Answer5 = RandomGREMeaning()
 
-        Simulcast.Language = GRE
+        Question.Language = GRE
         ' CInt converts whatever type Answer1 holds. A non-whole value is rounded to the nearest
         ' integer with ties going to even, so 4.5 becomes 4 and 5.5 becomes 6. A value that cannot
         ' be converted throws InvalidCastException. Label1 through Label5 follow Answer1 through
         ' Answer5 in order, which is the order the Result checks below rely on.
-        Label1.Text = Meanings(CInt(Simulcast.Answer1))
-        Label2.Text = Meanings(CInt(Simulcast.Answer2))
-        Label3.Text = Meanings(CInt(Simulcast.Answer3))
-        Label4.Text = Meanings(CInt(Simulcast.Answer4))
-        Label5.Text = Meanings(CInt(Simulcast.Answer5))
+        Label1.Text = Meanings(CInt(Question.Answer1))
+        Label2.Text = Meanings(CInt(Question.Answer2))
+        Label3.Text = Meanings(CInt(Question.Answer3))
+        Label4.Text = Meanings(CInt(Question.Answer4))
+        Label5.Text = Meanings(CInt(Question.Answer5))
         ' This overwrites whatever the status label showed after the previous answer, so any
         ' message placed there lasts only until the next round starts.
         ToolStripStatusLabel2.Text = "What does this word mean?"
@@ -4332,16 +4332,16 @@ Partial Public Class Form1
         ' means Answer5. Because the five compared values differ, at most one check matches. A
         ' Result outside 0..4 matches none of them, and Label6 keeps the word from the previous
         ' round, or its design-time text on the first round.
-        Simulcast.Result = RandomWord()
+        Question.Result = RandomWord()
         ' The word and the definition are both looked up with the same Answer value, which is what
         ' guarantees that the shown word's definition is among the five labels. For example,
         ' Answer3 = 7 and Result = 2 put "an angle that is more than 90 degrees; blunt; slow to
         ' understand" in Label3 and "obtuse" in Label6.
-        If All(0) = Simulcast.Result Then Label6.Text = Words(CInt(Simulcast.Answer1))
-        If All(1) = Simulcast.Result Then Label6.Text = Words(CInt(Simulcast.Answer2))
-        If All(2) = Simulcast.Result Then Label6.Text = Words(CInt(Simulcast.Answer3))
-        If All(3) = Simulcast.Result Then Label6.Text = Words(CInt(Simulcast.Answer4))
-        If All(4) = Simulcast.Result Then Label6.Text = Words(CInt(Simulcast.Answer5))
+        If All(0) = Question.Result Then Label6.Text = Words(CInt(Question.Answer1))
+        If All(1) = Question.Result Then Label6.Text = Words(CInt(Question.Answer2))
+        If All(2) = Question.Result Then Label6.Text = Words(CInt(Question.Answer3))
+        If All(3) = Question.Result Then Label6.Text = Words(CInt(Question.Answer4))
+        If All(4) = Question.Result Then Label6.Text = Words(CInt(Question.Answer5))
         ' This runs after Label6.Text is set, so if the label sizes itself to its text, the new
         ' word's width is used. CInt rounds the half-pixel case to even. For example, a 600-pixel
         ' form and a 121-pixel label give 300 - 60.5 = 239.5, which becomes 240.

@@ -4,7 +4,7 @@ Partial Public Class Form1
 #Region "Variables, Threads, & Stuff"
 
     ''' <summary>
-    ''' SAT is copied onto Simulcast.Language for each question. Only while a is 0 does RePromptSAT
+    ''' SAT is copied onto Question.Language for each question. Only while a is 0 does RePromptSAT
     ''' reset the score text.
     ''' </summary>
     Dim SAT As Integer = 6
@@ -15,7 +15,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' No value is returned, so callers should not read the result. The work is done through
-    ''' Simulcast and the labels.
+    ''' Question and the labels.
     ''' </summary>
     Private Function RePromptSAT()
 
@@ -461,21 +461,21 @@ Partial Public Class Form1
 
         ' Each AnswerN is used as an index into both arrays below, so it must fall in 0 to Length
         ' - 1 of each array. Any index past the end of either array throws.
-        Simulcast.Answer1 = RandomSATMeaning()
-        Simulcast.Answer2 = RandomSATMeaning()
-        Simulcast.Answer3 = RandomSATMeaning()
-        Simulcast.Answer4 = RandomSATMeaning()
-        Simulcast.Answer5 = RandomSATMeaning()
-        ' The list selector is stored with the indices so the whole question sits in Simulcast.
-        Simulcast.Language = SAT
+        Question.Answer1 = RandomSATMeaning()
+        Question.Answer2 = RandomSATMeaning()
+        Question.Answer3 = RandomSATMeaning()
+        Question.Answer4 = RandomSATMeaning()
+        Question.Answer5 = RandomSATMeaning()
+        ' The list selector is stored with the indices so the whole question sits in Question.
+        Question.Language = SAT
 
         ' Label N shows the meaning for AnswerN. Keeping slot N tied to AnswerN is what lets
         ' Result, a slot number, identify the correct label.
-        Label1.Text = SATVocabularyMeanings(Simulcast.Answer1)
-        Label2.Text = SATVocabularyMeanings(Simulcast.Answer2)
-        Label3.Text = SATVocabularyMeanings(Simulcast.Answer3)
-        Label4.Text = SATVocabularyMeanings(Simulcast.Answer4)
-        Label5.Text = SATVocabularyMeanings(Simulcast.Answer5)
+        Label1.Text = SATVocabularyMeanings(Question.Answer1)
+        Label2.Text = SATVocabularyMeanings(Question.Answer2)
+        Label3.Text = SATVocabularyMeanings(Question.Answer3)
+        Label4.Text = SATVocabularyMeanings(Question.Answer4)
+        Label5.Text = SATVocabularyMeanings(Question.Answer5)
 
         ' This prompt is reset on every new question, which replaces any text left from the
         ' previous answer.
@@ -491,14 +491,14 @@ Partial Public Class Form1
 
         ' Result chooses which of the five slots is correct. For example, Result = 2 puts the word
         ' for Answer3 in Label6, so the right meaning is the one shown in Label3.
-        Simulcast.Result = RandomWord()
+        Question.Result = RandomWord()
         ' If Result is outside 0 to 4, none of these lines match and Label6 keeps the word from
         ' the previous question.
-        If Answers(0) = Simulcast.Result Then Label6.Text = SATVocabularyWords(Simulcast.Answer1)
-        If Answers(1) = Simulcast.Result Then Label6.Text = SATVocabularyWords(Simulcast.Answer2)
-        If Answers(2) = Simulcast.Result Then Label6.Text = SATVocabularyWords(Simulcast.Answer3)
-        If Answers(3) = Simulcast.Result Then Label6.Text = SATVocabularyWords(Simulcast.Answer4)
-        If Answers(4) = Simulcast.Result Then Label6.Text = SATVocabularyWords(Simulcast.Answer5)
+        If Answers(0) = Question.Result Then Label6.Text = SATVocabularyWords(Question.Answer1)
+        If Answers(1) = Question.Result Then Label6.Text = SATVocabularyWords(Question.Answer2)
+        If Answers(2) = Question.Result Then Label6.Text = SATVocabularyWords(Question.Answer3)
+        If Answers(3) = Question.Result Then Label6.Text = SATVocabularyWords(Question.Answer4)
+        If Answers(4) = Question.Result Then Label6.Text = SATVocabularyWords(Question.Answer5)
         ' This centres Label6 on the form's outer width, which includes its borders. For example,
         ' a form 400 wide and a label 120 wide give Left = 200 - 60 = 140.
         Label6.Left = (Me.Width / 2) - (Label6.Width / 2)

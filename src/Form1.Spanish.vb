@@ -3921,19 +3921,19 @@ Partial Public Class Form1
         ' Five separate picks, each used as an index into both K and J. This method never compares
         ' them with one another, so nothing here stops two choices from being the same entry or
         ' showing the same text.
-        Simulcast.Answer1 = RandomSpanishMeaning()
-        Simulcast.Answer2 = RandomSpanishMeaning()
-        Simulcast.Answer3 = RandomSpanishMeaning()
-        Simulcast.Answer4 = RandomSpanishMeaning()
-        Simulcast.Answer5 = RandomSpanishMeaning()
-        Simulcast.Language = Spanish
+        Question.Answer1 = RandomSpanishMeaning()
+        Question.Answer2 = RandomSpanishMeaning()
+        Question.Answer3 = RandomSpanishMeaning()
+        Question.Answer4 = RandomSpanishMeaning()
+        Question.Answer5 = RandomSpanishMeaning()
+        Question.Language = Spanish
         ' The order is fixed: choice n goes to Label n, from Answer1 to Label1 through Answer5 to
         ' Label5. The mapping at the end depends on this order.
-        Label1.Text = K(Simulcast.Answer1)
-        Label2.Text = K(Simulcast.Answer2)
-        Label3.Text = K(Simulcast.Answer3)
-        Label4.Text = K(Simulcast.Answer4)
-        Label5.Text = K(Simulcast.Answer5)
+        Label1.Text = K(Question.Answer1)
+        Label2.Text = K(Question.Answer2)
+        Label3.Text = K(Question.Answer3)
+        Label4.Text = K(Question.Answer4)
+        Label5.Text = K(Question.Answer5)
         ' The prompt is reset on every call, so any message left from the previous round is
         ' replaced.
         ToolStripStatusLabel2.Text = "What does the above word mean?"
@@ -3947,16 +3947,16 @@ Partial Public Class Form1
         T(4) = 4
         ' Result chooses which of the five choices is the correct one. A value of 0 selects the
         ' word behind Label1, and a value of 4 selects the word behind Label5.
-        Simulcast.Result = RandomWord()
+        Question.Result = RandomWord()
         ' Exactly one of these five tests matches when Result is between 0 and 4. Label6 then
         ' shows J of the answer on Label(Result + 1), which makes that label the right choice. If
         ' Result falls outside 0 to 4, no test matches and Label6 keeps its text from the previous
         ' question.
-        If T(0) = Simulcast.Result Then Label6.Text = J(Simulcast.Answer1)
-        If T(1) = Simulcast.Result Then Label6.Text = J(Simulcast.Answer2)
-        If T(2) = Simulcast.Result Then Label6.Text = J(Simulcast.Answer3)
-        If T(3) = Simulcast.Result Then Label6.Text = J(Simulcast.Answer4)
-        If T(4) = Simulcast.Result Then Label6.Text = J(Simulcast.Answer5)
+        If T(0) = Question.Result Then Label6.Text = J(Question.Answer1)
+        If T(1) = Question.Result Then Label6.Text = J(Question.Answer2)
+        If T(2) = Question.Result Then Label6.Text = J(Question.Answer3)
+        If T(3) = Question.Result Then Label6.Text = J(Question.Answer4)
+        If T(4) = Question.Result Then Label6.Text = J(Question.Answer5)
         ' This runs after Label6.Text is set, because an AutoSize label only takes its new width
         ' once it has the new text. MyBase.Width is the form's outer width, borders included. The
         ' "/" operator gives a Double, which is rounded to the nearest even integer when stored in

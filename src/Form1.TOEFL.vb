@@ -7,10 +7,10 @@ Partial Public Class Form1
     ''' Carries the current question between prompts: the five answer indices, the slot of the
     ''' correct answer and the language value, all written by RePromptTOEFL.
     ''' </summary>
-    Dim Simulcast As Relay
+    Dim Question As Relay
     Dim a As Integer
     ''' <summary>
-    ''' Copied into Simulcast.Language each time a question is built.
+    ''' Copied into Question.Language each time a question is built.
     ''' </summary>
     Dim TOEFL As Integer = 5
 
@@ -35,7 +35,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Builds one question: picks five definitions and shows them in Label1 to Label5. It then puts
     ''' the word belonging to one of them in Label6 and asks the question in the status bar. Nothing
-    ''' here reads the learner's pick; it only sets up Simulcast and the labels for the answer that
+    ''' here reads the learner's pick; it only sets up Question and the labels for the answer that
     ''' follows.
     ''' </summary>
     Private Function RePromptTOEFL()
@@ -834,23 +834,23 @@ Partial Public Class Form1
         ' Each answer is later converted with CType to Integer and used directly as an index into
         ' VocabDef and VocabEx. RandomTOEFLMeaning therefore has to yield values from 0 to 390, or
         ' filling the labels throws IndexOutOfRangeException.
-        Simulcast.Answer1 = RandomTOEFLMeaning()
-        Simulcast.Answer2 = RandomTOEFLMeaning()
-        Simulcast.Answer3 = RandomTOEFLMeaning()
-        Simulcast.Answer4 = RandomTOEFLMeaning()
-        Simulcast.Answer5 = RandomTOEFLMeaning()
-        ' Simulcast.Language is refreshed from TOEFL on each prompt. A later change to TOEFL is
+        Question.Answer1 = RandomTOEFLMeaning()
+        Question.Answer2 = RandomTOEFLMeaning()
+        Question.Answer3 = RandomTOEFLMeaning()
+        Question.Answer4 = RandomTOEFLMeaning()
+        Question.Answer5 = RandomTOEFLMeaning()
+        ' Question.Language is refreshed from TOEFL on each prompt. A later change to TOEFL is
         ' not seen there until the next call.
-        Simulcast.Language = TOEFL
+        Question.Language = TOEFL
 
         ' Labels 1 to 5 take their definitions in the same order as Answer1 to Answer5, which is
         ' what lets slot k in Result map to Label(k+1). Keep this order matched with the checks
         ' below.
-        Label1.Text = VocabDef(CType(Simulcast.Answer1, Integer))
-        Label2.Text = VocabDef(CType(Simulcast.Answer2, Integer))
-        Label3.Text = VocabDef(CType(Simulcast.Answer3, Integer))
-        Label4.Text = VocabDef(CType(Simulcast.Answer4, Integer))
-        Label5.Text = VocabDef(CType(Simulcast.Answer5, Integer))
+        Label1.Text = VocabDef(CType(Question.Answer1, Integer))
+        Label2.Text = VocabDef(CType(Question.Answer2, Integer))
+        Label3.Text = VocabDef(CType(Question.Answer3, Integer))
+        Label4.Text = VocabDef(CType(Question.Answer4, Integer))
+        Label5.Text = VocabDef(CType(Question.Answer5, Integer))
 
         ' The question text is written on every prompt, replacing whatever the status label showed
         ' after the previous answer.
@@ -870,25 +870,25 @@ Partial Public Class Form1
         ' slot k means the word comes from Answer(k+1) with its definition in Label(k+1). For
         ' example, Result = 2 puts VocabEx(Answer3) in Label6, and Label3 holds the matching
         ' VocabDef(Answer3).
-        Simulcast.Result = RandomWord()
+        Question.Result = RandomWord()
 
         ' Each Gradezilla(k) equals k, so these five tests are the same as comparing Result with 0
         ' through 4, and at most one can match. If Result falls outside 0 to 4, none matches and
         ' Label6 keeps the word it showed before.
-        If Gradezilla(0) = Simulcast.Result Then
-            Label6.Text = VocabEx(CType(Simulcast.Answer1, Integer))
+        If Gradezilla(0) = Question.Result Then
+            Label6.Text = VocabEx(CType(Question.Answer1, Integer))
         End If
-        If Gradezilla(1) = Simulcast.Result Then
-            Label6.Text = VocabEx(CType(Simulcast.Answer2, Integer))
+        If Gradezilla(1) = Question.Result Then
+            Label6.Text = VocabEx(CType(Question.Answer2, Integer))
         End If
-        If Gradezilla(2) = Simulcast.Result Then
-            Label6.Text = VocabEx(CType(Simulcast.Answer3, Integer))
+        If Gradezilla(2) = Question.Result Then
+            Label6.Text = VocabEx(CType(Question.Answer3, Integer))
         End If
-        If Gradezilla(3) = Simulcast.Result Then
-            Label6.Text = VocabEx(CType(Simulcast.Answer4, Integer))
+        If Gradezilla(3) = Question.Result Then
+            Label6.Text = VocabEx(CType(Question.Answer4, Integer))
         End If
-        If Gradezilla(4) = Simulcast.Result Then
-            Label6.Text = VocabEx(CType(Simulcast.Answer5, Integer))
+        If Gradezilla(4) = Question.Result Then
+            Label6.Text = VocabEx(CType(Question.Answer5, Integer))
         End If
         ' The label is centred after the word is assigned, so the width used is that of the new
         ' text when the label sizes itself to it. "/" divides as Double, and CType rounds to the

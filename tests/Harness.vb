@@ -55,7 +55,7 @@ Friend Module Harness
     End Function
 
     Function Question(ByVal form As Form1) As Relay
-        Return CType(GetType(Form1).GetField("Simulcast", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form), Relay)
+        Return CType(GetType(Form1).GetField("Question", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form), Relay)
     End Function
 
     Function RightButton(ByVal form As Form1) As Button

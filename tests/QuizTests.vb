@@ -23,7 +23,7 @@ Public Class QuizTests
             End Sub)
     End Sub
 
-    ''' <summary>GRE and Spanish write the question through Simulcast as the other lists do.</summary>
+    ''' <summary>GRE and Spanish write the question into the Question field as the other lists do.</summary>
     <Fact>
     Sub AWrongPickIsCountedAndARightOneBringsTheNextQuestion()
         WithForm(
