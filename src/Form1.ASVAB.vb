@@ -2272,7 +2272,7 @@ Partial Public Class Form1
 
         ' If no test has been run yet, show an empty score.
 
-2222:   If a = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0"
+2222:   If Answered = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0"
 
     End Function
 End Class

@@ -2686,8 +2686,8 @@ Partial Public Class Form1
         ' Width of 151 give 400 - 75.5 = 324.5, which VB rounds to even as 324.
         Label6.Left = (Me.Width / 2) - (Label6.Width / 2)
 
-        ' Only an a of 0 resets the status line to its zero text. Any other a leaves
+        ' Only an Answered of 0 resets the status line to its zero text. Any other value leaves
         ' ToolStripStatusLabel1 as this function found it.
-        If a = 0 Then : ToolStripStatusLabel1.Text = ("0% = 0 of 0") : End If
+        If Answered = 0 Then : ToolStripStatusLabel1.Text = ("0% = 0 of 0") : End If
     End Function
 End Class

@@ -649,8 +649,8 @@ Partial Public Class Form1
         ' wide and a label 120 wide: 200.5 - 60 = 140.5, stored as 140 because a half rounds to
         ' the even number.
         Label6.Left = Me.Width / 2 - Label6.Width / 2
-        ' Writes the zero score only while no correct answer has been counted. Once a is nonzero,
+        ' Writes the zero score only while no answer has been counted. Once Answered is nonzero,
         ' this routine leaves ToolStripStatusLabel1 as it is.
-        If a = 0 Then ToolStripStatusLabel1.Text = "0% = " & "0" & " of 0"
+        If Answered = 0 Then ToolStripStatusLabel1.Text = "0% = " & "0" & " of 0"
     End Function
 End Class

@@ -47,8 +47,8 @@ Partial Public Class Form1
         ' For example, a form width of 400 and a label width of 100 give Left = 200 - 50 = 150.
         ' The halves are Double and are converted back to an Integer.
         Label6.Left = ((Me.Width) / 2) - (Label6.Width / 2) 'Moves label6 to a centered location.
-        ' Once a is not 0, this line does nothing and the score text is left alone.
-        If a = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0" ' Make .Text appear when form loads. Otherwise the Text self waits until after the 1st click.
+        ' Once Answered is not 0, this line does nothing and the score text is left alone.
+        If Answered = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0" ' Make .Text appear when form loads. Otherwise the Text self waits until after the 1st click.
     End Function
     '===============================================================================================================
     'Internet section
@@ -86,7 +86,7 @@ Partial Public Class Form1
         ' This stays after the Label6.Text assignment so the centring uses the width of the new
         ' prompt.
         Label6.Left = ((Me.Width) / 2) - (Label6.Width / 2) 'Moves label6 to a centered location.
-        If a = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0" ' Make .Text appear when form loads. Otherwise the Text self waits until after the 1st click.
+        If Answered = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0" ' Make .Text appear when form loads. Otherwise the Text self waits until after the 1st click.
     End Function
     '===============================================================================================================
     'TEMPLATE section
@@ -120,7 +120,7 @@ Partial Public Class Form1
         If numbers(3) = Question.Result Then Label6.Text = Fact(Question.Answer4)
         If numbers(4) = Question.Result Then Label6.Text = Fact(Question.Answer5)
         Label6.Left = ((Me.Width) / 2) - (Label6.Width / 2) 'Moves label6 to a centered location.
-        If a = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0" ' Make .Text appear when form loads. Otherwise the Text self waits until after the 1st click.
+        If Answered = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0" ' Make .Text appear when form loads. Otherwise the Text self waits until after the 1st click.
     End Function
     ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     'Random Numbers are stored here.

@@ -818,8 +818,8 @@ Partial Public Class Form1
         ' Left. For example, a form Width of 500 and a label Width of 121 give 250 - 60.5 = 189.5,
         ' which becomes 190. A label wider than the form gets a negative Left.
         Label6.Left = Me.Width / 2 - Label6.Width / 2
-        ' The score line is written only while a is 0. Otherwise it is left as it was, so a
+        ' The score line is written only while Answered is 0. Otherwise it is left as it was, so a
         ' running score is not wiped when a new question is shown.
-        If a = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0"
+        If Answered = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0"
     End Function
 End Class

@@ -1432,10 +1432,10 @@ Partial Public Class Form1
         ' not ClientSize.Width. A label wider than the form gives a negative Left: 800 and 900
         ' give −50, and the first 50 pixels of the word lie past the left edge.
         Label6.Left = (Me.Width / 2) - (Label6.Width / 2)
-        ' The status text is reset only when a is 0. For any other
+        ' The status text is reset only when Answered is 0. For any other
         ' value this function leaves ToolStripStatusLabel1 as it was, so the score shown there
         ' carries across calls.
-        If a = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0"
+        If Answered = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0"
     End Function
 
 End Class

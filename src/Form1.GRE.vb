@@ -4346,10 +4346,10 @@ Partial Public Class Form1
         ' word's width is used. CInt rounds the half-pixel case to even. For example, a 600-pixel
         ' form and a 121-pixel label give 300 - 60.5 = 239.5, which becomes 240.
         Label6.Left = CInt(Me.Width / 2 - Label6.Width / 2)
-        ' This only writes the score text while a is 0; for any other value, the score text
+        ' This only writes the score text while Answered is 0; for any other value, the score text
         ' from earlier answers is left as it is. Because it runs every round, any round that
-        ' starts with a still at 0 shows the empty score again.
-        If a = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0"
+        ' starts with Answered still at 0 shows the empty score again.
+        If Answered = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0"
         ' Inside a function, its own name used without an argument list is the implicit return
         ' variable, not a recursive call. Nothing in this body assigns that variable, and with no
         ' As clause the function's type is Object, so callers receive Nothing.

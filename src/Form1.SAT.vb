@@ -4,8 +4,8 @@ Partial Public Class Form1
 #Region "Variables, Threads, & Stuff"
 
     ''' <summary>
-    ''' SAT is copied onto Question.Language for each question. Only while a is 0 does RePromptSAT
-    ''' reset the score text.
+    ''' SAT is copied onto Question.Language for each question. Only while Answered is 0 does
+    ''' RePromptSAT reset the score text.
     ''' </summary>
     Dim SAT As Integer = 6
 
@@ -503,9 +503,9 @@ Partial Public Class Form1
         ' a form 400 wide and a label 120 wide give Left = 200 - 60 = 140.
         Label6.Left = (Me.Width / 2) - (Label6.Width / 2)
 
-        ' The zero score is written only while a is 0. In any other case the existing score text
-        ' is left as it is.
-        If a = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0"
+        ' The zero score is written only while Answered is 0. In any other case the existing score
+        ' text is left as it is.
+        If Answered = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0"
 
 
     End Function

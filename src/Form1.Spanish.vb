@@ -3964,9 +3964,9 @@ Partial Public Class Form1
         ' as 240; a label of 123 gives 238.5, stored as 238.
         Label6.Left = ((MyBase.Width / 2) - (Label6.Width / 2))
         ' The score line follows the pattern "percent = correct of total". It is only written
-        ' while a is 0. Otherwise the status label keeps whatever score text it already
+        ' while Answered is 0. Otherwise the status label keeps whatever score text it already
         ' holds.
-        If a = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0"
+        If Answered = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0"
 
 
     End Function

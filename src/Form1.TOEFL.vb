@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' correct answer and the language value, all written by RePromptTOEFL.
     ''' </summary>
     Dim Question As Relay
-    Dim a As Integer
+    Dim Answered As Integer
     ''' <summary>
     ''' Copied into Question.Language each time a question is built.
     ''' </summary>
@@ -896,10 +896,10 @@ Partial Public Class Form1
         ' Width of 121, 200 - 60.5 = 139.5, which becomes 140. Me.Width is the outer width of the
         ' form, border included, not the client area.
         Label6.Left = CType(Me.Width / 2 - Label6.Width / 2, Integer)
-        ' The score line is reset to "0% = 0 of 0" only while a equals zero. Otherwise the text
-        ' already there is left untouched, so a running score carries over to the new question.
+        ' The score line is reset to "0% = 0 of 0" only while Answered equals zero. Otherwise the
+        ' text already there is left untouched, so a running score carries over to the new question.
         ' The text reads as a percentage, then correct answers of answers given.
-        If a = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0"
+        If Answered = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0"
     End Function
 #End Region
 
