@@ -2241,19 +2241,10 @@ Partial Public Class Form1
 2207:   Label5.Text = ASVABMeanings(Question.Answer5)
 2208:   ToolStripStatusLabel2.Text = "What does the above word mean?"
 
-        ' Declare an array to hold the label indexes. The indexes will
-        ' be used to determine which label holds the meaning of the word to
-        ' be shown.
-        ' The array called "Command" holds the indexes 0 to 4 of the five
-        ' labels Label1 to Label5. One of them is randomly chosen by the
-        ' function RandomWord.
+        ' The function RandomWord randomly chooses one of the five labels,
+        ' 0 to 4 for Label1 to Label5. That label holds the meaning of the
+        ' word to be shown.
 
-2209:   Dim Command(4) As Integer
-2210:   Command(0) = 0
-2211:   Command(1) = 1
-2212:   Command(2) = 2
-2213:   Command(3) = 3
-2214:   Command(4) = 4
 2215:   Question.Result = RandomWord()
 
         ' Use a branching ladder to test for the random Result. Once the
@@ -2261,13 +2252,13 @@ Partial Public Class Form1
         ' from the array of words ASVABWords(). The index to ASVABWords() is
         ' equal to the index of the meaning shown in the chosen label.
         ' That is why Answer1 is used as the index to ASVABWords() if
-        ' Result = Command(0).
+        ' Result = 0.
 
-2216:   If Command(0) = Question.Result Then Label6.Text = ASVABWords(Question.Answer1)
-2217:   If Command(1) = Question.Result Then Label6.Text = ASVABWords(Question.Answer2)
-2218:   If Command(2) = Question.Result Then Label6.Text = ASVABWords(Question.Answer3)
-2219:   If Command(3) = Question.Result Then Label6.Text = ASVABWords(Question.Answer4)
-2220:   If Command(4) = Question.Result Then Label6.Text = ASVABWords(Question.Answer5)
+2216:   If Question.Result = 0 Then Label6.Text = ASVABWords(Question.Answer1)
+2217:   If Question.Result = 1 Then Label6.Text = ASVABWords(Question.Answer2)
+2218:   If Question.Result = 2 Then Label6.Text = ASVABWords(Question.Answer3)
+2219:   If Question.Result = 3 Then Label6.Text = ASVABWords(Question.Answer4)
+2220:   If Question.Result = 4 Then Label6.Text = ASVABWords(Question.Answer5)
 2221:   Label6.Left = Me.Width / 2 - Label6.Width / 2
 
         ' If no test has been run yet, show an empty score.

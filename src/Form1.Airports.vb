@@ -2649,14 +2649,6 @@ Partial Public Class Form1
 
         ' The question text is the same for every airport round; only Label6 changes.
         ToolStripStatusLabel2.Text = "What is the airport code of this city?"
-        ' Answer holds five elements, 0 to 4. Each one holds its own index, so comparing with
-        ' Answer(k) is the same as comparing with slot number k.
-        Dim Answer(4) As Integer
-        Answer(0) = 0
-        Answer(1) = 1
-        Answer(2) = 2
-        Answer(3) = 3
-        Answer(4) = 4
         ' Result picks which of the five shown codes is the right one. Only 0 to 4 match a branch
         ' below. Any other value leaves Label6 showing the city from the previous question while
         ' the five codes are new.
@@ -2664,21 +2656,16 @@ Partial Public Class Form1
         ' Result 0 means the first slot is correct, so the city shown comes from the same index
         ' whose code is in Label1. For example, if Answer1 were 85, Label1 would show "AMS" and
         ' Label6 "Amsterdam, Netherlands".
-        If Answer(0) = Question.Result Then : Label6.Text = Airport(Question.Answer1)
-        End If
+        If Question.Result = 0 Then Label6.Text = Airport(Question.Answer1)
         ' Result 1 means the second slot: the city shown is paired with the code in Label2.
-        If Answer(1) = Question.Result Then : Label6.Text = Airport(Question.Answer2)
-        End If
+        If Question.Result = 1 Then Label6.Text = Airport(Question.Answer2)
         ' Result 2 means the third slot: Label6 shows Airport(Answer3), whose code is the one in
         ' Label3.
-        If Answer(2) = Question.Result Then : Label6.Text = Airport(Question.Answer3)
-        End If
+        If Question.Result = 2 Then Label6.Text = Airport(Question.Answer3)
         ' Result 3 means the fourth slot: the city shown matches the code in Label4.
-        If Answer(3) = Question.Result Then : Label6.Text = Airport(Question.Answer4)
-        End If
+        If Question.Result = 3 Then Label6.Text = Airport(Question.Answer4)
         ' Result 4 means the fifth slot: the city shown matches the code in Label5.
-        If Answer(4) = Question.Result Then : Label6.Text = Airport(Question.Answer5)
-        End If
+        If Question.Result = 4 Then Label6.Text = Airport(Question.Answer5)
 
         ' Centers the city label on the form's Width after the text is set, because a label that
         ' sizes itself to its text only has its new Width once Text changes. The division gives a
@@ -2688,6 +2675,6 @@ Partial Public Class Form1
 
         ' Only an Answered of 0 resets the status line to its zero text. Any other value leaves
         ' ToolStripStatusLabel1 as this function found it.
-        If Answered = 0 Then : ToolStripStatusLabel1.Text = ("0% = 0 of 0") : End If
+        If Answered = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0"
     End Function
 End Class

@@ -625,23 +625,15 @@ Partial Public Class Form1
         Label4.Text = Answer(Question.Answer4)
         Label5.Text = Answer(Question.Answer5)
         ToolStripStatusLabel2.Text = "What is the capital city of this region?"
-        ' Maps each box position to the number Result is compared with: 0 for Label1 through 4 for
-        ' Label5.
-        Dim Answers(4) As Integer
-        Answers(0) = 0 '--First Box
-        Answers(1) = 1 '--Second Box
-        Answers(2) = 2 '--Third Box
-        Answers(3) = 3 '--Fourth Box
-        Answers(4) = 4 '--Fifth Box
         Question.Result = RandomWord()
         ' Only the box whose position equals Result puts its region into Label6, and that makes it
         ' the correct box for this question. If Result falls outside 0 to 4, none of these lines
         ' runs and Label6 keeps the region from the previous question.
-        If Answers(0) = Question.Result Then Label6.Text = Capital(Question.Answer1)
-        If Answers(1) = Question.Result Then Label6.Text = Capital(Question.Answer2)
-        If Answers(2) = Question.Result Then Label6.Text = Capital(Question.Answer3)
-        If Answers(3) = Question.Result Then Label6.Text = Capital(Question.Answer4)
-        If Answers(4) = Question.Result Then Label6.Text = Capital(Question.Answer5)
+        If Question.Result = 0 Then Label6.Text = Capital(Question.Answer1)
+        If Question.Result = 1 Then Label6.Text = Capital(Question.Answer2)
+        If Question.Result = 2 Then Label6.Text = Capital(Question.Answer3)
+        If Question.Result = 3 Then Label6.Text = Capital(Question.Answer4)
+        If Question.Result = 4 Then Label6.Text = Capital(Question.Answer5)
 
         ' Centres Label6 on the form and runs after Label6.Text is set, so the label's width for
         ' the new region is used if the label sizes to its text. Me.Width is the outer width,
@@ -651,6 +643,6 @@ Partial Public Class Form1
         Label6.Left = Me.Width / 2 - Label6.Width / 2
         ' Writes the zero score only while no answer has been counted. Once Answered is nonzero,
         ' this routine leaves ToolStripStatusLabel1 as it is.
-        If Answered = 0 Then ToolStripStatusLabel1.Text = "0% = " & "0" & " of 0"
+        If Answered = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0"
     End Function
 End Class

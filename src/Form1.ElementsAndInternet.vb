@@ -32,17 +32,16 @@ Partial Public Class Form1
         Label4.Text = Text(Question.Answer4)
         Label5.Text = Text(Question.Answer5)
         ToolStripStatusLabel2.Text = "What is the symbol of this element?" 'Explains how to play.
-        Dim numbers() As Integer = {0, 1, 2, 3, 4}
         ' The chosen slot is stored in Question.Result, so a later check can compare the clicked
         ' label against it.
         Question.Result = RandomWord()
         ' Only a Result of 0 to 4 matches one of these lines. Any other value matches none, and
         ' Label6 keeps the prompt from the previous round.
-        If numbers(0) = Question.Result Then Label6.Text = Fact(Question.Answer1)
-        If numbers(1) = Question.Result Then Label6.Text = Fact(Question.Answer2) 'The 5 numbers generated above will assign 1 of the 5 choices to become the answer.
-        If numbers(2) = Question.Result Then Label6.Text = Fact(Question.Answer3)
-        If numbers(3) = Question.Result Then Label6.Text = Fact(Question.Answer4)
-        If numbers(4) = Question.Result Then Label6.Text = Fact(Question.Answer5)
+        If Question.Result = 0 Then Label6.Text = Fact(Question.Answer1)
+        If Question.Result = 1 Then Label6.Text = Fact(Question.Answer2) 'The 5 numbers generated above will assign 1 of the 5 choices to become the answer.
+        If Question.Result = 2 Then Label6.Text = Fact(Question.Answer3)
+        If Question.Result = 3 Then Label6.Text = Fact(Question.Answer4)
+        If Question.Result = 4 Then Label6.Text = Fact(Question.Answer5)
         ' This runs after Label6.Text is set, so any width change from the new text is included.
         ' For example, a form width of 400 and a label width of 100 give Left = 200 - 50 = 150.
         ' The halves are Double and are converted back to an Integer.
@@ -74,15 +73,14 @@ Partial Public Class Form1
         Label4.Text = Text(Question.Answer4)
         Label5.Text = Text(Question.Answer5)
         ToolStripStatusLabel2.Text = "What is the internet extension of this region?" 'Explains how to play.
-        Dim numbers() As Integer = {0, 1, 2, 3, 4}
         Question.Result = RandomWord()
         ' If Result is outside 0 to 4, none of these lines match and Label6 keeps its earlier
         ' text.
-        If numbers(0) = Question.Result Then Label6.Text = Fact(Question.Answer1)
-        If numbers(1) = Question.Result Then Label6.Text = Fact(Question.Answer2) 'The 5 numbers generated above will assign 1 of the 5 choices to become the answer.
-        If numbers(2) = Question.Result Then Label6.Text = Fact(Question.Answer3)
-        If numbers(3) = Question.Result Then Label6.Text = Fact(Question.Answer4)
-        If numbers(4) = Question.Result Then Label6.Text = Fact(Question.Answer5)
+        If Question.Result = 0 Then Label6.Text = Fact(Question.Answer1)
+        If Question.Result = 1 Then Label6.Text = Fact(Question.Answer2) 'The 5 numbers generated above will assign 1 of the 5 choices to become the answer.
+        If Question.Result = 2 Then Label6.Text = Fact(Question.Answer3)
+        If Question.Result = 3 Then Label6.Text = Fact(Question.Answer4)
+        If Question.Result = 4 Then Label6.Text = Fact(Question.Answer5)
         ' This stays after the Label6.Text assignment so the centring uses the width of the new
         ' prompt.
         Label6.Left = ((Me.Width) / 2) - (Label6.Width / 2) 'Moves label6 to a centered location.
@@ -111,14 +109,13 @@ Partial Public Class Form1
         Label4.Text = Text(Question.Answer4)
         Label5.Text = Text(Question.Answer5)
         ToolStripStatusLabel2.Text = "What does the above word mean?" 'Explains how to play.
-        Dim numbers() As Integer = {0, 1, 2, 3, 4}
         Question.Result = RandomWord()
         ' Only the slot matching Result, from 0 to 4, sets Label6.
-        If numbers(0) = Question.Result Then Label6.Text = Fact(Question.Answer1)
-        If numbers(1) = Question.Result Then Label6.Text = Fact(Question.Answer2) 'The 5 numbers generated above will assign 1 of the 5 choices to become the answer.
-        If numbers(2) = Question.Result Then Label6.Text = Fact(Question.Answer3)
-        If numbers(3) = Question.Result Then Label6.Text = Fact(Question.Answer4)
-        If numbers(4) = Question.Result Then Label6.Text = Fact(Question.Answer5)
+        If Question.Result = 0 Then Label6.Text = Fact(Question.Answer1)
+        If Question.Result = 1 Then Label6.Text = Fact(Question.Answer2) 'The 5 numbers generated above will assign 1 of the 5 choices to become the answer.
+        If Question.Result = 2 Then Label6.Text = Fact(Question.Answer3)
+        If Question.Result = 3 Then Label6.Text = Fact(Question.Answer4)
+        If Question.Result = 4 Then Label6.Text = Fact(Question.Answer5)
         Label6.Left = ((Me.Width) / 2) - (Label6.Width / 2) 'Moves label6 to a centered location.
         If Answered = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0" ' Make .Text appear when form loads. Otherwise the Text self waits until after the 1st click.
     End Function

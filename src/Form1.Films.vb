@@ -792,26 +792,19 @@ Partial Public Class Form1
         Label4.Text = years(Question.Answer4)
         Label5.Text = years(Question.Answer5)
         ToolStripStatusLabel2.Text = "What year was this film released?"
-        ' b holds 0 to 4, so b(i) equals i, and each test below reads as "Result = slot number".
         ' Slot number k (0-based) corresponds to AnswerK+1 and LabelK+1.
-        Dim b(4) As Integer
-        b(0) = 0
-        b(1) = 1
-        b(2) = 2
-        b(3) = 3
-        b(4) = 4
         ' Result picks which of the five slots holds the correct film. If it is outside 0 to 4,
         ' none of the tests below match and Label6 keeps the previous title, which no longer
         ' belongs to any of the new years.
         Question.Result = RandomWord()
-        ' Only one of these five tests can be true, because the b values all differ. The title is
-        ' taken from the same index whose year the matching label shows. For example, when Result
-        ' is 2, Label6 gets titles(Answer3) and Label3 shows the correct year.
-        If b(0) = Question.Result Then Label6.Text = titles(Question.Answer1)
-        If b(1) = Question.Result Then Label6.Text = titles(Question.Answer2)
-        If b(2) = Question.Result Then Label6.Text = titles(Question.Answer3)
-        If b(3) = Question.Result Then Label6.Text = titles(Question.Answer4)
-        If b(4) = Question.Result Then Label6.Text = titles(Question.Answer5)
+        ' Only one of these five tests can be true. The title is taken from the same index whose
+        ' year the matching label shows. For example, when Result is 2, Label6 gets titles(Answer3)
+        ' and Label3 shows the correct year.
+        If Question.Result = 0 Then Label6.Text = titles(Question.Answer1)
+        If Question.Result = 1 Then Label6.Text = titles(Question.Answer2)
+        If Question.Result = 2 Then Label6.Text = titles(Question.Answer3)
+        If Question.Result = 3 Then Label6.Text = titles(Question.Answer4)
+        If Question.Result = 4 Then Label6.Text = titles(Question.Answer5)
         ' This centres the title horizontally on the form's outer Width. It runs after the text is
         ' set so that Width reflects the new title if the label sizes itself to its text. The "/"
         ' operator gives a Double, which is rounded to the nearest even integer when stored in

@@ -1407,23 +1407,19 @@ Partial Public Class Form1
 
         'Randomly choose one of the words/definitions 
         'that appears on the page:
-        Dim LabelNumber(4) As Integer
-        ' Each element holds its own index, so LabelNumber(k) = Result is the same test as k =
-        ' Result. Result is therefore expected to be 0 to 4, naming which of Label1 to Label5
-        ' holds the definition of the question word.
-        LabelNumber(0) = 0 : LabelNumber(1) = 1 : LabelNumber(2) = 2 : LabelNumber(3) = 3 : LabelNumber(4) = 4
+        ' Result is expected to be 0 to 4, naming which of Label1 to Label5 holds the definition
+        ' of the question word.
         'Choose 1of 5 words to test (randomly). Remember which was chosen.
         Question.Result = RandomWord() 'this is the Label number, 0through4, to choose (Choose 1 of 5 words to test (Randomly)) 
-        ' These are five separate If statements, not ElseIf, so all five are tested; the
-        ' LabelNumber values are distinct, so at most one matches. Example: Result = 2 selects
-        ' Answer3, so Label6 shows GMAT(Answer3), the word whose definition is in Label3. If
-        ' Result is outside 0 to 4, no test matches and Label6 keeps the text it had before this
-        ' call.
-        If LabelNumber(0) = Question.Result Then Label6.Text = GMAT(Question.Answer1)
-        If LabelNumber(1) = Question.Result Then Label6.Text = GMAT(Question.Answer2)
-        If LabelNumber(2) = Question.Result Then Label6.Text = GMAT(Question.Answer3)
-        If LabelNumber(3) = Question.Result Then Label6.Text = GMAT(Question.Answer4)
-        If LabelNumber(4) = Question.Result Then Label6.Text = GMAT(Question.Answer5)
+        ' These are five separate If statements, not ElseIf, so all five are tested; at most one
+        ' matches. Example: Result = 2 selects Answer3, so Label6 shows GMAT(Answer3), the word
+        ' whose definition is in Label3. If Result is outside 0 to 4, no test matches and Label6
+        ' keeps the text it had before this call.
+        If Question.Result = 0 Then Label6.Text = GMAT(Question.Answer1)
+        If Question.Result = 1 Then Label6.Text = GMAT(Question.Answer2)
+        If Question.Result = 2 Then Label6.Text = GMAT(Question.Answer3)
+        If Question.Result = 3 Then Label6.Text = GMAT(Question.Answer4)
+        If Question.Result = 4 Then Label6.Text = GMAT(Question.Answer5)
         ' This runs after Label6.Text is set, so that when the label sizes itself to its text, the
         ' width used is the new word's. The / operator always yields a Double, and assigning it to
         ' the Integer Left rounds, with halves going to the nearest even number. Example: a form

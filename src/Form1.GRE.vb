@@ -4320,28 +4320,19 @@ Partial Public Class Form1
         ' message placed there lasts only until the next round starts.
         ToolStripStatusLabel2.Text = "What does this word mean?"
 
-        ' All(k) equals k, so each check below is the same as comparing Result with 0, 1, 2, 3 or
-        ' 4.
-        Dim All(4) As Integer
-        All(0) = 0
-        All(1) = 1
-        All(2) = 2
-        All(3) = 3
-        All(4) = 4
         ' Result chooses which of the five choices supplies the shown word: 0 means Answer1 and 4
-        ' means Answer5. Because the five compared values differ, at most one check matches. A
-        ' Result outside 0..4 matches none of them, and Label6 keeps the word from the previous
-        ' round, or its design-time text on the first round.
+        ' means Answer5. At most one check matches. A Result outside 0..4 matches none of them, and
+        ' Label6 keeps the word from the previous round, or its design-time text on the first round.
         Question.Result = RandomWord()
         ' The word and the definition are both looked up with the same Answer value, which is what
         ' guarantees that the shown word's definition is among the five labels. For example,
         ' Answer3 = 7 and Result = 2 put "an angle that is more than 90 degrees; blunt; slow to
         ' understand" in Label3 and "obtuse" in Label6.
-        If All(0) = Question.Result Then Label6.Text = Words(CInt(Question.Answer1))
-        If All(1) = Question.Result Then Label6.Text = Words(CInt(Question.Answer2))
-        If All(2) = Question.Result Then Label6.Text = Words(CInt(Question.Answer3))
-        If All(3) = Question.Result Then Label6.Text = Words(CInt(Question.Answer4))
-        If All(4) = Question.Result Then Label6.Text = Words(CInt(Question.Answer5))
+        If Question.Result = 0 Then Label6.Text = Words(CInt(Question.Answer1))
+        If Question.Result = 1 Then Label6.Text = Words(CInt(Question.Answer2))
+        If Question.Result = 2 Then Label6.Text = Words(CInt(Question.Answer3))
+        If Question.Result = 3 Then Label6.Text = Words(CInt(Question.Answer4))
+        If Question.Result = 4 Then Label6.Text = Words(CInt(Question.Answer5))
         ' This runs after Label6.Text is set, so if the label sizes itself to its text, the new
         ' word's width is used. CInt rounds the half-pixel case to even. For example, a 600-pixel
         ' form and a 121-pixel label give 300 - 60.5 = 239.5, which becomes 240.

@@ -480,25 +480,17 @@ Partial Public Class Form1
         ' This prompt is reset on every new question, which replaces any text left from the
         ' previous answer.
         ToolStripStatusLabel2.Text = "What does the above word mean?"
-        ' Answers holds the slot positions 0 to 4 in order, so each check below compares Result
-        ' with a position and not with a word index.
-        Dim Answers(4) As Integer
-        Answers(0) = 0
-        Answers(1) = 1
-        Answers(2) = 2
-        Answers(3) = 3
-        Answers(4) = 4
 
         ' Result chooses which of the five slots is correct. For example, Result = 2 puts the word
         ' for Answer3 in Label6, so the right meaning is the one shown in Label3.
         Question.Result = RandomWord()
         ' If Result is outside 0 to 4, none of these lines match and Label6 keeps the word from
         ' the previous question.
-        If Answers(0) = Question.Result Then Label6.Text = SATVocabularyWords(Question.Answer1)
-        If Answers(1) = Question.Result Then Label6.Text = SATVocabularyWords(Question.Answer2)
-        If Answers(2) = Question.Result Then Label6.Text = SATVocabularyWords(Question.Answer3)
-        If Answers(3) = Question.Result Then Label6.Text = SATVocabularyWords(Question.Answer4)
-        If Answers(4) = Question.Result Then Label6.Text = SATVocabularyWords(Question.Answer5)
+        If Question.Result = 0 Then Label6.Text = SATVocabularyWords(Question.Answer1)
+        If Question.Result = 1 Then Label6.Text = SATVocabularyWords(Question.Answer2)
+        If Question.Result = 2 Then Label6.Text = SATVocabularyWords(Question.Answer3)
+        If Question.Result = 3 Then Label6.Text = SATVocabularyWords(Question.Answer4)
+        If Question.Result = 4 Then Label6.Text = SATVocabularyWords(Question.Answer5)
         ' This centres Label6 on the form's outer width, which includes its borders. For example,
         ' a form 400 wide and a label 120 wide give Left = 200 - 60 = 140.
         Label6.Left = (Me.Width / 2) - (Label6.Width / 2)

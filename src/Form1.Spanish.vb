@@ -3937,14 +3937,6 @@ Partial Public Class Form1
         ' The prompt is reset on every call, so any message left from the previous round is
         ' replaced.
         ToolStripStatusLabel2.Text = "What does the above word mean?"
-        ' T(i) always equals i. Each test below is therefore the same as comparing Result with 0
-        ' to 4.
-        Dim T(4) As Integer
-        T(0) = 0
-        T(1) = 1
-        T(2) = 2
-        T(3) = 3
-        T(4) = 4
         ' Result chooses which of the five choices is the correct one. A value of 0 selects the
         ' word behind Label1, and a value of 4 selects the word behind Label5.
         Question.Result = RandomWord()
@@ -3952,11 +3944,11 @@ Partial Public Class Form1
         ' shows J of the answer on Label(Result + 1), which makes that label the right choice. If
         ' Result falls outside 0 to 4, no test matches and Label6 keeps its text from the previous
         ' question.
-        If T(0) = Question.Result Then Label6.Text = J(Question.Answer1)
-        If T(1) = Question.Result Then Label6.Text = J(Question.Answer2)
-        If T(2) = Question.Result Then Label6.Text = J(Question.Answer3)
-        If T(3) = Question.Result Then Label6.Text = J(Question.Answer4)
-        If T(4) = Question.Result Then Label6.Text = J(Question.Answer5)
+        If Question.Result = 0 Then Label6.Text = J(Question.Answer1)
+        If Question.Result = 1 Then Label6.Text = J(Question.Answer2)
+        If Question.Result = 2 Then Label6.Text = J(Question.Answer3)
+        If Question.Result = 3 Then Label6.Text = J(Question.Answer4)
+        If Question.Result = 4 Then Label6.Text = J(Question.Answer5)
         ' This runs after Label6.Text is set, because an AutoSize label only takes its new width
         ' once it has the new text. MyBase.Width is the form's outer width, borders included. The
         ' "/" operator gives a Double, which is rounded to the nearest even integer when stored in

@@ -856,15 +856,6 @@ Partial Public Class Form1
         ' after the previous answer.
         ToolStripStatusLabel2.Text = "What does the above word mean?"
 
-        ' Gradezilla maps each slot number to itself. Its five values must stay 0 to 4 in this
-        ' order, or Result no longer names the label that holds the right definition.
-        Dim Gradezilla(4) As Integer
-        Gradezilla(0) = 0
-        Gradezilla(1) = 1
-        Gradezilla(2) = 2
-        Gradezilla(3) = 3
-        Gradezilla(4) = 4
-
         ' The correct slot is drawn only after all five answers are picked and shown, so the word
         ' put in Label6 is always one of the five on screen. Result is expected in 0 to 4, and
         ' slot k means the word comes from Answer(k+1) with its definition in Label(k+1). For
@@ -872,22 +863,21 @@ Partial Public Class Form1
         ' VocabDef(Answer3).
         Question.Result = RandomWord()
 
-        ' Each Gradezilla(k) equals k, so these five tests are the same as comparing Result with 0
-        ' through 4, and at most one can match. If Result falls outside 0 to 4, none matches and
-        ' Label6 keeps the word it showed before.
-        If Gradezilla(0) = Question.Result Then
+        ' At most one of these five tests can match. If Result falls outside 0 to 4, none matches
+        ' and Label6 keeps the word it showed before.
+        If Question.Result = 0 Then
             Label6.Text = VocabEx(CType(Question.Answer1, Integer))
         End If
-        If Gradezilla(1) = Question.Result Then
+        If Question.Result = 1 Then
             Label6.Text = VocabEx(CType(Question.Answer2, Integer))
         End If
-        If Gradezilla(2) = Question.Result Then
+        If Question.Result = 2 Then
             Label6.Text = VocabEx(CType(Question.Answer3, Integer))
         End If
-        If Gradezilla(3) = Question.Result Then
+        If Question.Result = 3 Then
             Label6.Text = VocabEx(CType(Question.Answer4, Integer))
         End If
-        If Gradezilla(4) = Question.Result Then
+        If Question.Result = 4 Then
             Label6.Text = VocabEx(CType(Question.Answer5, Integer))
         End If
         ' The label is centred after the word is assigned, so the width used is that of the new
