@@ -125,29 +125,23 @@ Partial Public Class Form1
         ' Randomize with no argument reseeds from the system timer each time this function is
         ' called.
         Randomize()
-        Dim num As Integer = 0
         ' Rnd returns a value from 0 up to but not including 1, so Int(371 * Rnd()) gives 0 to
         ' 370.
-        num = Int(371 * Rnd())
-        Return num
+        Return Int(371 * Rnd())
     End Function
     ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     Private Function RandomInternetMeaning() As Integer
         Randomize()
-        Dim num As Integer = 0
         ' Int(237 * Rnd()) gives 0 to 236, one index for each of the 237 regions in
         ' RePromptInternet. If the arrays change length, this number must change with them.
-        num = Int(237 * Rnd())
-        Return num
+        Return Int(237 * Rnd())
     End Function
     ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     Private Function RandomElementsMeaning() As Integer
         Randomize()
-        Dim num As Integer = 0
         ' Int(109 * Rnd()) gives 0 to 108, covering all 109 elements in RePromptElements. If the
         ' arrays change length, this number must change with them.
-        num = Int(109 * Rnd())
-        Return num
+        Return Int(109 * Rnd())
     End Function
     ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
 End Class

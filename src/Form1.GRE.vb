@@ -4307,15 +4307,13 @@ Partial Public Class Form1
         Question.Answer5 = RandomGREMeaning()
 
         Question.Language = GRE
-        ' CInt converts whatever type Answer1 holds. A non-whole value is rounded to the nearest
-        ' integer with ties going to even, so 4.5 becomes 4 and 5.5 becomes 6. A value that cannot
-        ' be converted throws InvalidCastException. Label1 through Label5 follow Answer1 through
-        ' Answer5 in order, which is the order the Result checks below rely on.
-        Label1.Text = Meanings(CInt(Question.Answer1))
-        Label2.Text = Meanings(CInt(Question.Answer2))
-        Label3.Text = Meanings(CInt(Question.Answer3))
-        Label4.Text = Meanings(CInt(Question.Answer4))
-        Label5.Text = Meanings(CInt(Question.Answer5))
+        ' Label1 through Label5 follow Answer1 through Answer5 in order, which is the order the
+        ' Result checks below rely on.
+        Label1.Text = Meanings(Question.Answer1)
+        Label2.Text = Meanings(Question.Answer2)
+        Label3.Text = Meanings(Question.Answer3)
+        Label4.Text = Meanings(Question.Answer4)
+        Label5.Text = Meanings(Question.Answer5)
         ' This overwrites whatever the status label showed after the previous answer, so any
         ' message placed there lasts only until the next round starts.
         ToolStripStatusLabel2.Text = "What does this word mean?"
@@ -4328,11 +4326,11 @@ Partial Public Class Form1
         ' guarantees that the shown word's definition is among the five labels. For example,
         ' Answer3 = 7 and Result = 2 put "an angle that is more than 90 degrees; blunt; slow to
         ' understand" in Label3 and "obtuse" in Label6.
-        If Question.Result = 0 Then Label6.Text = Words(CInt(Question.Answer1))
-        If Question.Result = 1 Then Label6.Text = Words(CInt(Question.Answer2))
-        If Question.Result = 2 Then Label6.Text = Words(CInt(Question.Answer3))
-        If Question.Result = 3 Then Label6.Text = Words(CInt(Question.Answer4))
-        If Question.Result = 4 Then Label6.Text = Words(CInt(Question.Answer5))
+        If Question.Result = 0 Then Label6.Text = Words(Question.Answer1)
+        If Question.Result = 1 Then Label6.Text = Words(Question.Answer2)
+        If Question.Result = 2 Then Label6.Text = Words(Question.Answer3)
+        If Question.Result = 3 Then Label6.Text = Words(Question.Answer4)
+        If Question.Result = 4 Then Label6.Text = Words(Question.Answer5)
         ' This runs after Label6.Text is set, so if the label sizes itself to its text, the new
         ' word's width is used. CInt rounds the half-pixel case to even. For example, a 600-pixel
         ' form and a 121-pixel label give 300 - 60.5 = 239.5, which becomes 240.
@@ -4341,10 +4339,6 @@ Partial Public Class Form1
         ' from earlier answers is left as it is. Because it runs every round, any round that
         ' starts with Answered still at 0 shows the empty score again.
         If Answered = 0 Then ToolStripStatusLabel1.Text = "0% = 0 of 0"
-        ' Inside a function, its own name used without an argument list is the implicit return
-        ' variable, not a recursive call. Nothing in this body assigns that variable, and with no
-        ' As clause the function's type is Object, so callers receive Nothing.
-        Return RePromptGRE
     End Function
 
 End Class

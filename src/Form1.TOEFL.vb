@@ -831,9 +831,9 @@ Partial Public Class Form1
         VocabDef(389) = "ceremonially"
         VocabDef(390) = "against"
 
-        ' Each answer is later converted with CType to Integer and used directly as an index into
-        ' VocabDef and VocabEx. RandomTOEFLMeaning therefore has to yield values from 0 to 390, or
-        ' filling the labels throws IndexOutOfRangeException.
+        ' Each answer is used directly as an index into VocabDef and VocabEx. RandomTOEFLMeaning
+        ' therefore has to yield values from 0 to 390, or filling the labels throws
+        ' IndexOutOfRangeException.
         Question.Answer1 = RandomTOEFLMeaning()
         Question.Answer2 = RandomTOEFLMeaning()
         Question.Answer3 = RandomTOEFLMeaning()
@@ -846,11 +846,11 @@ Partial Public Class Form1
         ' Labels 1 to 5 take their definitions in the same order as Answer1 to Answer5, which is
         ' what lets slot k in Result map to Label(k+1). Keep this order matched with the checks
         ' below.
-        Label1.Text = VocabDef(CType(Question.Answer1, Integer))
-        Label2.Text = VocabDef(CType(Question.Answer2, Integer))
-        Label3.Text = VocabDef(CType(Question.Answer3, Integer))
-        Label4.Text = VocabDef(CType(Question.Answer4, Integer))
-        Label5.Text = VocabDef(CType(Question.Answer5, Integer))
+        Label1.Text = VocabDef(Question.Answer1)
+        Label2.Text = VocabDef(Question.Answer2)
+        Label3.Text = VocabDef(Question.Answer3)
+        Label4.Text = VocabDef(Question.Answer4)
+        Label5.Text = VocabDef(Question.Answer5)
 
         ' The question text is written on every prompt, replacing whatever the status label showed
         ' after the previous answer.
@@ -866,19 +866,19 @@ Partial Public Class Form1
         ' At most one of these five tests can match. If Result falls outside 0 to 4, none matches
         ' and Label6 keeps the word it showed before.
         If Question.Result = 0 Then
-            Label6.Text = VocabEx(CType(Question.Answer1, Integer))
+            Label6.Text = VocabEx(Question.Answer1)
         End If
         If Question.Result = 1 Then
-            Label6.Text = VocabEx(CType(Question.Answer2, Integer))
+            Label6.Text = VocabEx(Question.Answer2)
         End If
         If Question.Result = 2 Then
-            Label6.Text = VocabEx(CType(Question.Answer3, Integer))
+            Label6.Text = VocabEx(Question.Answer3)
         End If
         If Question.Result = 3 Then
-            Label6.Text = VocabEx(CType(Question.Answer4, Integer))
+            Label6.Text = VocabEx(Question.Answer4)
         End If
         If Question.Result = 4 Then
-            Label6.Text = VocabEx(CType(Question.Answer5, Integer))
+            Label6.Text = VocabEx(Question.Answer5)
         End If
         ' The label is centred after the word is assigned, so the width used is that of the new
         ' text when the label sizes itself to it. "/" divides as Double, and CType rounds to the
