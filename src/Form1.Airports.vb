@@ -1,8 +1,4 @@
 Option Explicit On
-Imports System.Media
-Imports System.Data.OleDb
-
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

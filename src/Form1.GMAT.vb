@@ -18,7 +18,6 @@ Partial Public Class Form1
     Private Function RePromptGMAT()
 
         'GMAT Vocabulary
-        'I. Compile GMAT Vocabulary and definitions
         'begin arrays
         Dim GMAT(1303) As String 'words to appear on page or text box
         ' GMAT and GMATDefinition are parallel: the word at index i is defined by the text at the
@@ -1374,7 +1373,6 @@ Partial Public Class Form1
         ' The last pair sits at index 1303, exactly the bound declared for both arrays. A pair
         ' added after it needs index 1304, with both Dim bounds raised to at least 1304 first.
         GMAT(1303) = "zephyr" : GMATDefinition(1303) = "a breeze"
-        'This completes I. Compile GMAT Vocabulary and Definitions 
 
         'Add Random 5 Vocabulary items
         Question.Answer1 = RandomGMATMeaning()
@@ -1388,11 +1386,8 @@ Partial Public Class Form1
         Question.Answer4 = RandomGMATMeaning()
         Question.Answer5 = RandomGMATMeaning()
 
-        'IV. Translate Language Selection into Variable for Arrays
         Question.Language = Me.GMAT
-        'This completes IV. Translate Language Selection into Variable for Arrays
 
-        'V. Print Vocabulary List on Page - Print 5 terms/definitions
         Label1.Text = GMATDefinition(Question.Answer1)
         ' Label k always gets the definition for Answer k. The question step below relies on this
         ' fixed pairing, so changing which Answer feeds which label means changing the matching If

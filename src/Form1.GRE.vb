@@ -1,13 +1,3 @@
-Imports System.Math
-Imports System.IO
-Imports System.Xml.XPath
-Imports System.Drawing.Image
-Imports System.Drawing.Graphics
-Imports System.Drawing.Printing
-Imports System.Drawing.Drawing2D
-Imports System.Text.RegularExpressions
-Imports System.Data.SqlClient
-Imports System.Data.ConnectionState
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -1,8 +1,3 @@
-Imports System.IO
-Imports System.Media
-Imports System.Drawing.Drawing2D
-Imports System.Drawing.Printing
-Imports System.Drawing.Text
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
